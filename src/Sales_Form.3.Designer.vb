@@ -1,4 +1,0 @@
-Partial Class Sales_Form
-    Inherits System.Windows.Forms.Form
-
-End Class

@@ -1,0 +1,90 @@
+Imports System.IO
+Imports System.Reflection
+Imports System.Threading
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Runs test code on one long-lived UI thread with a message loop, on a new database made from the
+''' shipped script, and answers the message boxes and print dialogs the program opens.
+''' </summary>
+Public Module Ui
+    Private _host As Control
+    Private ReadOnly _started As New ManualResetEvent(False)
+
+    ''' <summary>The text of each message box closed so far, and the titles of print dialogs.</summary>
+    Public ReadOnly Messages As New List(Of String)
+
+    ''' <summary>The answers given to Yes/No questions in turn; Yes when none is left.</summary>
+    Public ReadOnly Answers As New Queue(Of DialogResult)
+
+    Private Sub Start()
+        If _host IsNot Nothing Then Return
+        Dim thread As New Thread(Sub()
+                                     _host = New Control()
+                                     _host.CreateControl()
+                                     Dim closer As New System.Windows.Forms.Timer With {.Interval = 50}
+                                     AddHandler closer.Tick, AddressOf CloseDialogs
+                                     closer.Start()
+                                     _started.Set()
+                                     Application.Run()
+                                 End Sub)
+        thread.SetApartmentState(ApartmentState.STA)
+        thread.IsBackground = True
+        thread.Start()
+        _started.WaitOne()
+    End Sub
+
+    Private Sub CloseDialogs(sender As Object, e As EventArgs)
+        For Each form As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            If form.GetType().Name = "MessageBoxForm" Then
+                Messages.Add(CStr(form.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(form)))
+                Dim buttons = CType(form.GetType().GetField("msgbox_buttons", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(form), MessageBoxButtons)
+                form.DialogResult = If(buttons = MessageBoxButtons.YesNo, If(Answers.Count > 0, Answers.Dequeue(), DialogResult.Yes), DialogResult.OK)
+            ElseIf form.GetType().Name = "DialogForm" AndAlso form.Text = "Print" Then
+                Messages.Add("Print dialog")
+                form.DialogResult = DialogResult.Cancel
+            End If
+        Next
+    End Sub
+
+    ''' <summary>Runs the code on the UI thread, then lets the pending events (timers, renders) run.</summary>
+    Public Sub Run(ByVal action As Action, Optional ByVal settleMilliseconds As Integer = 300)
+        Start()
+        Dim failure As Exception = Nothing
+        _host.Invoke(Sub()
+                         Try
+                             action()
+                             Dim until = DateTime.Now.AddMilliseconds(settleMilliseconds)
+                             While DateTime.Now < until
+                                 Application.DoEvents()
+                                 Thread.Sleep(10)
+                             End While
+                         Catch ex As Exception
+                             failure = ex
+                         End Try
+                     End Sub)
+        If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
+    End Sub
+
+    ''' <summary>A new database file from the shipped script, logged out, and the program's forms closed.</summary>
+    Public Sub NewDatabase()
+        Run(Sub()
+                For Each form As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                    form.Dispose()
+                Next
+                Dim settings = My.MySettings.Default
+                settings.Reset()
+                settings.Database_File = Path.Combine(Path.GetTempPath(), "rmp-test-" & Guid.NewGuid().ToString("N") & ".db")
+            End Sub, 0)
+        Messages.Clear()
+        Answers.Clear()
+    End Sub
+
+    ''' <summary>Runs SQL on the test database and returns the first column of the first row.</summary>
+    Public Function Sql(ByVal text As String) As Object
+        Using connection = TableAdapterBase.OpenConnection(), command As New Mono.Data.Sqlite.SqliteCommand(text, connection)
+            Return command.ExecuteScalar()
+        End Using
+    End Function
+End Module
