@@ -14,6 +14,145 @@ Partial Public Class Temp_Inv_Form
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
+    ''' Recalculates customer data, discounts and VAT on every line of the open invoice and saves
+    ''' them, as Save and Save and Print do for admin and master. False when the grid is empty.
+    ''' </summary>
+    Private Function SaveInvoice() As Boolean
+        ' An empty grid returns here before the discount is divided by the row count.
+        If Sales_TableDataGridView.RowCount() = 0 Then
+            Return False
+        End If
+
+
+        Dim C_Num As Integer = Sales_TableDataGridView.RowCount
+
+
+        Dim A1 As String
+        Dim C_Name As String
+        Dim A2 As String
+
+
+        Dim Discount As Decimal = Nothing
+        If Txt_Ins_Discount.Text = "" Then
+            Discount = Nothing
+        Else
+            Dim iteminsdisc As Decimal = Nothing
+            iteminsdisc = Val(Txt_Ins_Discount.Text)
+            ' The invoice discount is split evenly over every line, e.g. 30 over 3 lines
+            ' gives 10 per line. An empty box leaves Discount at 0, since Nothing is 0 for
+            ' Decimal.
+            Discount = iteminsdisc / C_Num
+        End If
+        ' Mobile and info are kept only when a name is entered. Otherwise all three
+        ' customer fields are cleared on every line.
+        If Txt_Cus_Name.Text = "" Then
+            C_Name = ""
+            A1 = ""
+            A2 = ""
+        Else
+            C_Name = Txt_Cus_Name.Text
+            A1 = Txt_Cus_Mob.Text
+            A2 = Txt_Cus_Info.Text
+        End If
+
+
+        ' The loop walks the rows through the binding source's Current. It must start from
+        ' the first row, or rows before the current position would keep stale values.
+        Sales_TableBindingSource.MoveFirst()
+
+        For Y = 0 To Sales_TableBindingSource.Count - 1
+            Dim rowView As DataRowView = CType(Sales_TableBindingSource.Current, DataRowView)
+            rowView.Item("Sell_Cus_Mob") = A1
+            rowView.Item("Sell_Cus_Name") = C_Name
+            rowView.Item("Sell_Cus_Info") = A2
+            rowView.Item("Sell_Pay_Method") = ComboPay_Method.Text
+            ' The per-line share of the invoice discount is stored on each row.
+            rowView.Item("Sell_Ist_Disc") = Discount
+
+            Dim unitprice As Decimal = rowView.Item("Sell_Price")
+            Dim unitqty As Integer = rowView.Item("Sell_Qty")
+            Dim totalprice As Decimal = Nothing
+
+            totalprice = unitprice * unitqty
+            rowView.Item("Sell_Totals") = totalprice
+
+            Dim Sellsoriginalprice As Decimal = Nothing
+
+            If rowView.Item("Sell_Dis_Percentage") = 0 Then
+                rowView.Item("Sell_Discount") = 0
+            Else
+
+                Dim unitprice2 As Decimal = rowView.Item("Sell_Price")
+                Dim unitqty2 As Integer = rowView.Item("Sell_Qty")
+                Sellsoriginalprice = unitprice2 * unitqty2
+
+                Dim newdiscountprice1 As Decimal = Nothing
+                Dim Post_Sale_Dis As Decimal = Nothing
+                Dim A8 As Decimal = rowView.Item("Sell_Dis_Percentage")
+                newdiscountprice1 = Sellsoriginalprice * A8
+                ' Percentage discount for a line, e.g. 200 × 3 at 10% gives 600 × 10 / 100
+                ' = 60.
+                Post_Sale_Dis = newdiscountprice1 / 100
+                rowView.Item("Sell_Discount") = Post_Sale_Dis
+
+            End If
+
+            If My.Settings.Vats = "Yes" Then
+
+                Dim saleprice As Decimal = rowView.Item("Sell_Price")
+                Dim saleqty As Integer = rowView.Item("Sell_Qty")
+                Sellsoriginalprice = saleprice * saleqty
+
+                Dim Discount_item As Decimal = rowView.Item("Sell_Discount")
+                ' The net for VAT subtracts both the line discount and this line's share
+                ' of the invoice discount.
+                Sellsoriginalprice = (Sellsoriginalprice - Discount_item) - Discount
+
+                Dim taxmoneyprice As Decimal = Nothing
+                Dim taxmoneysell As Decimal = Nothing
+                Dim taxpricetaka As Decimal = My.Settings.Vat_Amo
+                ' For example, price 200 and qty 3 give 600. A 10% line discount makes
+                ' that 540, and a share of 10 makes it 530. With Vat_Amo 5, Sell_TAX
+                ' becomes 26.5.
+                taxmoneyprice = Sellsoriginalprice * taxpricetaka
+                taxmoneysell = taxmoneyprice / 100
+                rowView.Item("Sell_TAX") = taxmoneysell
+
+            Else
+                rowView.Item("Sell_TAX") = 0
+            End If
+            ' Every line is stamped with the logged-in inputer ID each time the invoice is
+            ' saved.
+            rowView.Item("Sell_Inputer") = My.Settings.InputerID
+
+
+            ' Without MoveNext every pass would rewrite the same row.
+            Sales_TableBindingSource.MoveNext()
+        Next
+        ' Pending grid and binding edits are committed first, so the last edited row
+        ' reaches the adapter Update.
+        Me.Validate()
+        Sales_TableBindingSource.EndEdit()
+
+        Sales_TableTableAdapter.Update(MainDataSet.Sales_Table)
+
+        Sales_All_CustTableAdapter.Fill(Me.MainDataSet.Sales_All_Cust)
+
+        Sales_SumsTableAdapter.Fill(Me.MainDataSet.Sales_Sums)
+
+        Sales_SumsTableAdapter.FillBy(Me.MainDataSet.Sales_Sums, Sell_Inv_IDTextBox.Text)
+        Return True
+    End Function
+
+    Private Sub Btn_Save_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Save.Click
+        Try
+            If My.Settings.U_role = "admin" Or My.Settings.U_role = "master" Then SaveInvoice()
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' Admin and master roles recalculate customer data, discounts and VAT on every line and save
     ''' them before printing. All other roles can only reload and print an invoice that already
     ''' exists.
@@ -22,129 +161,7 @@ Partial Public Class Temp_Inv_Form
 
         Try
             If My.Settings.U_role = "admin" Or My.Settings.U_role = "master" Then
-                ' An empty grid returns here before the discount is divided by the row count.
-                If Sales_TableDataGridView.RowCount() = 0 Then
-                    Return
-                End If
-
-
-                Dim C_Num As Integer = Sales_TableDataGridView.RowCount
-
-
-                Dim A1 As String
-                Dim C_Name As String
-                Dim A2 As String
-
-
-                Dim Discount As Decimal = Nothing
-                If Txt_Ins_Discount.Text = "" Then
-                    Discount = Nothing
-                Else
-                    Dim iteminsdisc As Decimal = Nothing
-                    iteminsdisc = Val(Txt_Ins_Discount.Text)
-                    ' The invoice discount is split evenly over every line, e.g. 30 over 3 lines
-                    ' gives 10 per line. An empty box leaves Discount at 0, since Nothing is 0 for
-                    ' Decimal.
-                    Discount = iteminsdisc / C_Num
-                End If
-                ' Mobile and info are kept only when a name is entered. Otherwise all three
-                ' customer fields are cleared on every line.
-                If Txt_Cus_Name.Text = "" Then
-                    C_Name = ""
-                    A1 = ""
-                    A2 = ""
-                Else
-                    C_Name = Txt_Cus_Name.Text
-                    A1 = Txt_Cus_Mob.Text
-                    A2 = Txt_Cus_Info.Text
-                End If
-
-
-                ' The loop walks the rows through the binding source's Current. It must start from
-                ' the first row, or rows before the current position would keep stale values.
-                Sales_TableBindingSource.MoveFirst()
-
-                For Y = 0 To Sales_TableBindingSource.Count - 1
-                    Dim rowView As DataRowView = CType(Sales_TableBindingSource.Current, DataRowView)
-                    rowView.Item("Sell_Cus_Mob") = A1
-                    rowView.Item("Sell_Cus_Name") = C_Name
-                    rowView.Item("Sell_Cus_Info") = A2
-                    rowView.Item("Sell_Pay_Method") = ComboPay_Method.Text
-                    ' The per-line share of the invoice discount is stored on each row.
-                    rowView.Item("Sell_Ist_Disc") = Discount
-
-                    Dim unitprice As Decimal = rowView.Item("Sell_Price")
-                    Dim unitqty As Integer = rowView.Item("Sell_Qty")
-                    Dim totalprice As Decimal = Nothing
-
-                    totalprice = unitprice * unitqty
-                    rowView.Item("Sell_Totals") = totalprice
-
-                    Dim Sellsoriginalprice As Decimal = Nothing
-
-                    If rowView.Item("Sell_Dis_Percentage") = 0 Then
-                        rowView.Item("Sell_Discount") = 0
-                    Else
-
-                        Dim unitprice2 As Decimal = rowView.Item("Sell_Price")
-                        Dim unitqty2 As Integer = rowView.Item("Sell_Qty")
-                        Sellsoriginalprice = unitprice2 * unitqty2
-
-                        Dim newdiscountprice1 As Decimal = Nothing
-                        Dim Post_Sale_Dis As Decimal = Nothing
-                        Dim A8 As Decimal = rowView.Item("Sell_Dis_Percentage")
-                        newdiscountprice1 = Sellsoriginalprice * A8
-                        ' Percentage discount for a line, e.g. 200 × 3 at 10% gives 600 × 10 / 100
-                        ' = 60.
-                        Post_Sale_Dis = newdiscountprice1 / 100
-                        rowView.Item("Sell_Discount") = Post_Sale_Dis
-
-                    End If
-
-                    If My.Settings.Vats = "Yes" Then
-
-                        Dim saleprice As Decimal = rowView.Item("Sell_Price")
-                        Dim saleqty As Integer = rowView.Item("Sell_Qty")
-                        Sellsoriginalprice = saleprice * saleqty
-
-                        Dim Discount_item As Decimal = rowView.Item("Sell_Discount")
-                        ' The net for VAT subtracts both the line discount and this line's share
-                        ' of the invoice discount.
-                        Sellsoriginalprice = (Sellsoriginalprice - Discount_item) - Discount
-
-                        Dim taxmoneyprice As Decimal = Nothing
-                        Dim taxmoneysell As Decimal = Nothing
-                        Dim taxpricetaka As Decimal = My.Settings.Vat_Amo
-                        ' For example, price 200 and qty 3 give 600. A 10% line discount makes
-                        ' that 540, and a share of 10 makes it 530. With Vat_Amo 5, Sell_TAX
-                        ' becomes 26.5.
-                        taxmoneyprice = Sellsoriginalprice * taxpricetaka
-                        taxmoneysell = taxmoneyprice / 100
-                        rowView.Item("Sell_TAX") = taxmoneysell
-
-                    Else
-                        rowView.Item("Sell_TAX") = 0
-                    End If
-                    ' Every line is stamped with the logged-in inputer ID each time the invoice is
-                    ' saved.
-                    rowView.Item("Sell_Inputer") = My.Settings.InputerID
-
-
-                    ' Without MoveNext every pass would rewrite the same row.
-                    Sales_TableBindingSource.MoveNext()
-                Next
-                ' Pending grid and binding edits are committed first, so the last edited row
-                ' reaches the adapter Update.
-                Me.Validate()
-                Sales_TableBindingSource.EndEdit()
-
-                Sales_TableTableAdapter.Update(MainDataSet.Sales_Table)
-
-                Sales_All_CustTableAdapter.Fill(Me.MainDataSet.Sales_All_Cust)
-
-                Sales_SumsTableAdapter.Fill(Me.MainDataSet.Sales_Sums)
-
-                Sales_SumsTableAdapter.FillBy(Me.MainDataSet.Sales_Sums, Sell_Inv_IDTextBox.Text)
+                If Not SaveInvoice() Then Return
 
                 ' Without an invoice ID in this box, no report is loaded or printed.
                 If Sell_Inv_IDTextBox1.Text = "" Then
