@@ -388,7 +388,7 @@ Partial Public Class Sales_Form
                     load_Discount = drv("Offer_Value")
                     ' The grid is detached while the new row is filled and saved, and rebound only
                     ' after the cart has been reloaded.
-                    Me.Sales_TableDataGridView.DataSource = ""
+                    Me.Sales_TableDataGridView.DataSource = Nothing
                     Me.Sales_TableBindingSource.AddNew()
                     Me.Sell_Pro_IDTextBox.Text = load_ID
                     Me.Sell_PriceTextBox.Text = load_Sell_Price

@@ -80,7 +80,7 @@ Partial Public Class Temp_Inv_Form
                     ' The grid is detached while the new row is filled and saved, and rebound
                     ' further down. If any step in between throws, the catch only shows the
                     ' message, so the grid stays unbound.
-                    Sales_TableDataGridView.DataSource = ""
+                    Sales_TableDataGridView.DataSource = Nothing
 
                     Sales_TableBindingSource.AddNew()
                     Sell_Cus_MobTextBox.Text = Cus_Mob

@@ -66,6 +66,7 @@ Public Class TableAdapterBase
 
     ''' <summary>Fills the table from a query whose parameters are @p0, @p1, ... in order.</summary>
     Protected Function FillSql(ByVal dataTable As DataTable, ByVal sql As String, ParamArray values() As Object) As Integer
+        BindingCompat.Attach()
         If ClearBeforeFill Then dataTable.Clear()
         Using connection As SqliteConnection = OpenConnection(), command As SqliteCommand = NewCommand(connection, sql, values)
             Using adapter As New SqliteDataAdapter(command)

@@ -158,7 +158,7 @@ Partial Public Class Temp_Inv_Form
             pay_method = Convert.ToString(Sales_TableDataGridView.Rows(0).Cells.Item(13).Value)
             ' The grid stays unbound while the new row is filled and saved; rebinding it
             ' afterwards raises DataBindingComplete, which recomputes every line.
-            Sales_TableDataGridView.DataSource = ""
+            Sales_TableDataGridView.DataSource = Nothing
 
 
             ' AddNew makes the new row current, and the Sell_ text boxes below fill that row

@@ -88,3 +88,47 @@ Public Module Ui
         End Using
     End Function
 End Module
+
+''' <summary>Steps that many jobs begin with, taken as a user takes them.</summary>
+Public Module Steps
+    ''' <summary>Starts the main window as the program does, on the test database.</summary>
+    Public Function StartProgram() As Main_Form
+        Dim main As Main_Form = Nothing
+        Run(Sub()
+                main = My.MyProject.Forms.Main_Form
+                main.Show()
+            End Sub, 500)
+        Return main
+    End Function
+
+    ''' <summary>Toolbar "Login", then the user id, the password and the Login button.</summary>
+    Public Sub LogIn(ByVal main As Main_Form, ByVal userId As String, ByVal password As String)
+        Run(Sub()
+                main.ToolLog_Status.PerformClick()
+                Dim login = My.MyProject.Forms.Login_Form
+                login.Txt_User_ID.Text = userId
+                login.Txt_Password.Text = password
+                login.Button1.PerformClick()
+            End Sub)
+    End Sub
+
+    ''' <summary>A user with the role given, straight into the database.</summary>
+    Public Sub AddUser(ByVal userId As String, ByVal role As String)
+        Sql("INSERT INTO User_Table VALUES ('" & userId & "', 'pw', 'User " & userId & "', 'Q?', 'A', '', '" & role & "', 'Yes')")
+    End Sub
+End Module
+
+Public Module Keyboard
+    ''' <summary>Raises a key press on the control as the keyboard does (KeyDown, with the form's preview).</summary>
+    Public Sub Press(ByVal control As Control, ByVal key As Keys)
+        Dim args As New KeyEventArgs(key)
+        Dim form = control.FindForm()
+        If form IsNot Nothing AndAlso form.KeyPreview Then Invoke(form, "OnKeyDown", args)
+        If Not args.Handled Then Invoke(control, "OnKeyDown", args)
+    End Sub
+
+    Private Sub Invoke(ByVal target As Control, ByVal method As String, ByVal args As KeyEventArgs)
+        Dim info = target.GetType().GetMethod(method, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        info.Invoke(target, {args})
+    End Sub
+End Module
