@@ -6,7 +6,8 @@ Imports System.Runtime.CompilerServices
 ''' on: BindingSource.AddNew does not move to the new row, EndEdit does not write the bound
 ''' controls' text into the row (and Validate is not implemented), and a list that becomes empty
 ''' leaves its controls showing the last row's values where .NET clears them. Attach makes the
-''' bindings of the open forms behave as on .NET; the table adapters call it before each fill.
+''' bindings of the open forms behave as on .NET; the table adapters call it before each fill,
+''' and Filled after it.
 ''' </summary>
 Friend Module BindingCompat
     Private ReadOnly BoundControls As New ConditionalWeakTable(Of Object, List(Of Binding))
@@ -67,5 +68,27 @@ Friend Module BindingCompat
                 target.SetValue(binding.Control, If(target.PropertyType Is GetType(String), "", Nothing))
             Next
         End If
+    End Sub
+
+    ''' <summary>
+    ''' Raises DataBindingComplete on the open grids that show the table just filled: .NET raises
+    ''' it whenever a grid's list changes, Mono only when the grid is bound, and the forms compute
+    ''' their totals in that event.
+    ''' </summary>
+    Friend Sub Filled(ByVal table As DataTable)
+        For Each form As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            RaiseBindingComplete(form, table)
+        Next
+    End Sub
+
+    Private Sub RaiseBindingComplete(ByVal control As Control, ByVal table As DataTable)
+        Dim grid As DataGridView = TryCast(control, DataGridView)
+        Dim source As BindingSource = If(grid Is Nothing, Nothing, TryCast(grid.DataSource, BindingSource))
+        If source IsNot Nothing AndAlso TypeOf source.List Is DataView AndAlso CType(source.List, DataView).Table Is table Then
+            GetType(DataGridView).GetMethod("OnDataBindingComplete", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {New DataGridViewBindingCompleteEventArgs(ListChangedType.Reset)})
+        End If
+        For Each child As Control In control.Controls
+            RaiseBindingComplete(child, table)
+        Next
     End Sub
 End Module

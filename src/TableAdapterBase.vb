@@ -71,7 +71,9 @@ Public Class TableAdapterBase
         Using connection As SqliteConnection = OpenConnection(), command As SqliteCommand = NewCommand(connection, sql, values)
             Using adapter As New SqliteDataAdapter(command)
                 adapter.MissingSchemaAction = MissingSchemaAction.Ignore
-                Return adapter.Fill(dataTable)
+                Dim count As Integer = adapter.Fill(dataTable)
+                BindingCompat.Filled(dataTable)
+                Return count
             End Using
         End Using
     End Function

@@ -535,9 +535,8 @@ Partial Public Class Temp_Inv_Form
             Me.Validate()
             Me.Sales_TableBindingSource.EndEdit()
             Me.Sales_TableTableAdapter.Update(Me.MainDataSet.Sales_Table)
-            ' This path reloads the cart by table number, while the remove button reloads it by
-            ' the invoice selected in ListBox1.
-            Me.Sales_TableTableAdapter.FillBy_Cart(Me.MainDataSet.Sales_Table, Txt_Table_No.Text)
+            ' Reloads the invoice selected in ListBox1, as the remove button does.
+            Me.Sales_TableTableAdapter.FillBy_inv_id(Me.MainDataSet.Sales_Table, ListBox1.SelectedValue)
 
             Me.Product_Sum_SellTableAdapter.Fill(Me.MainDataSet.Product_Sum_Sell)
         Catch ex As Exception

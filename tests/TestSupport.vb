@@ -132,3 +132,21 @@ Public Module Keyboard
         info.Invoke(target, {args})
     End Sub
 End Module
+
+Public Module Fixtures
+    ''' <summary>Pizza (P1, 100) and Burger (B1, 50, on a 10% offer) with stock bought.</summary>
+    Public Sub AddProducts()
+        Sql("INSERT INTO Product_Table (Product_Code, Product_Name, Sell_Price, Offer_Status, Offer_Value) VALUES ('P1', 'Pizza', 100, 'no', 0), ('B1', 'Burger', 50, 'yes', 10)")
+        Sql("INSERT INTO Purchase_Product_Table (PP_ProID, PP_Qty, PP_Date) VALUES (1, 20, '2026-01-01'), (2, 10, '2026-01-01')")
+    End Sub
+
+    ''' <summary>A saved line of an invoice, as Sales_Form's Save leaves it (no VAT).</summary>
+    Public Sub AddSoldLine(ByVal invoice As Integer, ByVal code As String, ByVal qty As Integer, Optional ByVal customer As String = "Ann", Optional ByVal mobile As String = "0171", Optional ByVal day As String = "2026-12-01")
+        Dim price As Integer = If(code = "P1", 100, 50)
+        Dim offer As Integer = If(code = "P1", 0, 10)
+        Sql(String.Format("INSERT INTO Sales_Table (Sell_Pro_ID, Sell_Price, Sell_Cus_Name, Sell_Cus_Info, Sell_TAX, Sell_Discount, Sell_Inputer, Sell_Date, Sell_Pro_Name, Sell_Pro_Code, Sell_Status, Sell_Qty, Sell_Inv_ID, Sell_Ist_Disc, Sell_Totals, Sell_Table_No, Sell_Pay_Method, Sell_Cus_Mob, Sell_Edit_Valid, Sell_Dis_Percentage) " &
+            "VALUES ({0}, {1}, '{2}', 'Road 1', 0, {3}, 'Admin', '{4} 00:00:00', '{5}', '{6}', 'Sell', {7}, '{8}', 0, {9}, '4', 'Cash', '{10}', 'Yes', {11})",
+            If(code = "P1", 1, 2), price, customer, price * qty * offer / 100, day, If(code = "P1", "Pizza", "Burger"), code, qty, invoice, price * qty, mobile, offer))
+        Sql("INSERT OR IGNORE INTO InvoiceID_Table (InvId) VALUES (" & invoice & ")")
+    End Sub
+End Module
