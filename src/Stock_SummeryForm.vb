@@ -1,6 +1,5 @@
 Public Class Stock_SummeryForm
     Private Sub Stock_SummeryForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Me.Stock_SummeryTableAdapter.Fill(Me.DataSet1.Stock_Summery)
         Me.Sales_TableTableAdapter.Fill(Me.DataSet1.Sales_Table)
         Me.Purchase_Product_TableTableAdapter.Fill(Me.DataSet1.Purchase_Product_Table)
         Me.Product_TableTableAdapter.Fill(Me.DataSet1.Product_Table)
@@ -72,6 +71,8 @@ Public Class Stock_SummeryForm
             ' After an error the report is still refreshed below.
             MessageBox.Show(ex.Message)
         End Try
+        ' The summery is read after the rebuild above, so the report shows the new figures.
+        Me.Stock_SummeryTableAdapter.Fill(Me.DataSet1.Stock_Summery)
         Me.ReportViewer1.RefreshReport()
     End Sub
 
