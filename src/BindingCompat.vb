@@ -7,7 +7,7 @@ Imports System.Runtime.CompilerServices
 ''' controls' text into the row (and Validate is not implemented), and a list that becomes empty
 ''' leaves its controls showing the last row's values where .NET clears them. Attach makes the
 ''' bindings of the open forms behave as on .NET; the table adapters call it before each fill,
-''' and Filled after it.
+''' Filled after it, and Updating before each save.
 ''' </summary>
 Friend Module BindingCompat
     Private ReadOnly BoundControls As New ConditionalWeakTable(Of Object, List(Of Binding))
@@ -89,6 +89,26 @@ Friend Module BindingCompat
         End If
         For Each child As Control In control.Controls
             RaiseBindingComplete(child, table)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Writes into the current row the bound properties that raise no change event (a picture
+    ''' box's Image), which .NET writes at EndEdit, before the table is saved.
+    ''' </summary>
+    Friend Sub Updating(ByVal table As DataTable)
+        For Each form As Form In Application.OpenForms
+            WriteSilentBindings(form, table)
+        Next
+    End Sub
+
+    Private Sub WriteSilentBindings(ByVal control As Control, ByVal table As DataTable)
+        For Each binding As Binding In control.DataBindings
+            Dim row As DataRowView = If(binding.BindingManagerBase Is Nothing OrElse binding.BindingManagerBase.Count = 0, Nothing, TryCast(binding.BindingManagerBase.Current, DataRowView))
+            If row IsNot Nothing AndAlso row.Row.Table Is table AndAlso TypeDescriptor.GetEvents(control)(binding.PropertyName & "Changed") Is Nothing Then binding.WriteValue()
+        Next
+        For Each child As Control In control.Controls
+            WriteSilentBindings(child, table)
         Next
     End Sub
 End Module

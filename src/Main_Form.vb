@@ -31,16 +31,25 @@ Public Class Main_Form
         Me.Close()
     End Sub
 
-    Private Sub CutToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles CutToolStripMenuItem.Click
+    ''' <summary>The text box that has the focus in the active window, or Nothing.</summary>
+    Private Function FocusedTextBox() As TextBoxBase
+        Dim active As Control = If(Me.ActiveMdiChild, CType(Me, Form)).ActiveControl
+        While TypeOf active Is ContainerControl
+            active = CType(active, ContainerControl).ActiveControl
+        End While
+        Return TryCast(active, TextBoxBase)
+    End Function
 
+    Private Sub CutToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles CutToolStripMenuItem.Click
+        If FocusedTextBox() IsNot Nothing Then FocusedTextBox().Cut()
     End Sub
 
     Private Sub CopyToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles CopyToolStripMenuItem.Click
-
+        If FocusedTextBox() IsNot Nothing Then FocusedTextBox().Copy()
     End Sub
 
     Private Sub PasteToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles PasteToolStripMenuItem.Click
-
+        If FocusedTextBox() IsNot Nothing Then FocusedTextBox().Paste()
     End Sub
 
     Private Sub ToolBarToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ToolBarToolStripMenuItem.Click

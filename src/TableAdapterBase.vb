@@ -85,6 +85,7 @@ Public Class TableAdapterBase
 
     ''' <summary>Writes the table's changed rows to the stored table. An added row gets its database key.</summary>
     Public Overridable Function Update(ByVal dataTable As DataTable) As Integer
+        BindingCompat.Updating(dataTable)
         Dim count As Integer = 0
         Dim changed() As DataRow = dataTable.Select("", "", DataViewRowState.Added Or DataViewRowState.ModifiedCurrent Or DataViewRowState.Deleted)
         If changed.Length = 0 Then Return 0

@@ -112,6 +112,18 @@ Public Module Steps
             End Sub)
     End Sub
 
+    ''' <summary>File > View Invoice, then a click on the invoice at that place in the list.</summary>
+    Public Function ViewInvoice(ByVal main As Main_Form, ByVal index As Integer) As Temp_Inv_Form
+        Dim view As Temp_Inv_Form = Nothing
+        Run(Sub()
+                main.PrintToolStripMenuItem.PerformClick()
+                view = My.MyProject.Forms.Temp_Inv_Form
+                view.ListBox1.SelectedIndex = index
+                view.GetType().GetMethod("OnMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(view.ListBox1, {New MouseEventArgs(MouseButtons.Left, 1, 5, 20, 0)})
+            End Sub)
+        Return view
+    End Function
+
     ''' <summary>A user with the role given, straight into the database.</summary>
     Public Sub AddUser(ByVal userId As String, ByVal role As String)
         Sql("INSERT INTO User_Table VALUES ('" & userId & "', 'pw', 'User " & userId & "', 'Q?', 'A', '', '" & role & "', 'Yes')")

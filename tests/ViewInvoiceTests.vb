@@ -16,14 +16,7 @@ Public Class ViewInvoiceTests
         AddSoldLine(1, "P1", 2)
         AddSoldLine(2, "P1", 1, "Bob", "0999")
         AddSoldLine(2, "B1", 2, "Bob", "0999")
-        Dim view As Temp_Inv_Form = Nothing
-        Run(Sub()
-                main.PrintToolStripMenuItem.PerformClick()
-                view = My.MyProject.Forms.Temp_Inv_Form
-                view.ListBox1.SelectedIndex = 1
-                view.GetType().GetMethod("OnMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(view.ListBox1, {New MouseEventArgs(MouseButtons.Left, 1, 5, 20, 0)})
-            End Sub)
-        Return view
+        Return ViewInvoice(main, 1)
     End Function
 
     <Fact>
