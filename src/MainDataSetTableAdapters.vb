@@ -114,20 +114,14 @@ Namespace MainDataSetTableAdapters
         End Sub
     End Class
 
+    ''' <summary>The same table as DataSet1's.</summary>
     Public Class Product_TableTableAdapter
-        Inherits TableAdapterBase
-
-        Public Sub New()
-            MyBase.New("Product_Table", "SELECT * FROM Product_Table", "Product_Table", "ProductID")
-        End Sub
+        Inherits DataSet1TableAdapters.Product_TableTableAdapter
     End Class
 
+    ''' <summary>The same table as DataSet1's.</summary>
     Public Class Purchase_Product_TableTableAdapter
-        Inherits TableAdapterBase
-
-        Public Sub New()
-            MyBase.New("Purchase_Product_Table", "SELECT * FROM Purchase_Product_Table", "Purchase_Product_Table", "PPID")
-        End Sub
+        Inherits DataSet1TableAdapters.Purchase_Product_TableTableAdapter
     End Class
 
     Public Class Product_Add_StocksTableAdapter

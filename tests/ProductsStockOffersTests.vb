@@ -1,13 +1,6 @@
 ''' <summary>Products, stock and offers, each through its form as Main_Form opens it.</summary>
 Public Class ProductsStockOffersTests
 
-    Private Function StartAsAdmin() As Main_Form
-        NewDatabase()
-        Dim main = StartProgram()
-        LogIn(main, "Admin", "admin")
-        Return main
-    End Function
-
     <Fact>
     Public Sub ProductsAreAddedEditedAndDeleted()
         Dim main = StartAsAdmin()

@@ -3,9 +3,7 @@ Public Class ReportsTests
 
     ''' <summary>Invoice 1 (Ann, two pizzas) on 1 December, invoice 2 (Bob, a burger) on 5 December.</summary>
     Private Function StartWithSales() As Main_Form
-        NewDatabase()
-        Dim main = StartProgram()
-        LogIn(main, "Admin", "admin")
+        Dim main = StartAsAdmin()
         AddProducts()
         AddSoldLine(1, "P1", 2, "Ann", "0171", "2026-12-01")
         AddSoldLine(2, "B1", 1, "Bob", "0999", "2026-12-05")

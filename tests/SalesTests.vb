@@ -3,11 +3,8 @@ Public Class SalesTests
 
     ''' <summary>Logged in as Admin with two products (the burger on a 10% offer) in stock.</summary>
     Private Function OpenSale() As Sales_Form
-        NewDatabase()
-        Dim main = StartProgram()
-        LogIn(main, "Admin", "admin")
-        Sql("INSERT INTO Product_Table (Product_Code, Product_Name, Sell_Price, Offer_Status, Offer_Value) VALUES ('P1', 'Pizza', 100, 'no', 0), ('B1', 'Burger', 50, 'yes', 10)")
-        Sql("INSERT INTO Purchase_Product_Table (PP_ProID, PP_Qty, PP_Date) VALUES (1, 20, '2026-01-01'), (2, 10, '2026-01-01')")
+        Dim main = StartAsAdmin()
+        AddProducts()
         Dim sale As Sales_Form = Nothing
         Run(Sub()
                 main.NewToolStripMenuItem.PerformClick()

@@ -1,13 +1,6 @@
 ''' <summary>Settings, users, password recovery, shop info, print setting, about and the Edit, View and Windows menus.</summary>
 Public Class SettingsAndToolsTests
 
-    Private Function StartAsAdmin() As Main_Form
-        NewDatabase()
-        Dim main = StartProgram()
-        LogIn(main, "Admin", "admin")
-        Return main
-    End Function
-
     <Fact>
     Public Sub SettingsAreSavedAndUsedByTheNextSale()
         Dim main = StartAsAdmin()

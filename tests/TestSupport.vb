@@ -101,6 +101,14 @@ Public Module Steps
         Return main
     End Function
 
+    ''' <summary>A new database, the program started and Admin logged in.</summary>
+    Public Function StartAsAdmin() As Main_Form
+        NewDatabase()
+        Dim main = StartProgram()
+        LogIn(main, "Admin", "admin")
+        Return main
+    End Function
+
     ''' <summary>Toolbar "Login", then the user id, the password and the Login button.</summary>
     Public Sub LogIn(ByVal main As Main_Form, ByVal userId As String, ByVal password As String)
         Run(Sub()
