@@ -130,7 +130,10 @@ Public Class SettingsAndToolsTests
                 shop.Button2.PerformClick()
                 shop.OW_Ins_NameTextBox.Text = "Blue Lagoon"
                 shop.OW_Ins_Con_infoTextBox.Text = "Harbour Road 9"
-                shop.OW_LogoPictureBox.Load(logo)
+                shop.OW_LogoPictureBox.ImageLocation = logo
+            End Sub)
+        Run(Sub()
+                Dim shop = My.MyProject.Forms.Owner_Form
                 shop.Button2.PerformClick()
                 shop.Close()
             End Sub)
