@@ -152,13 +152,13 @@ Partial Public Class Sales_Form
 
     'shortcut key
     Protected Overrides Sub OnKeyDown(ByVal e As KeyEventArgs)
-        ' A form only sees keys pressed in its child controls when KeyPreview is set. Any of Alt,
-        ' Ctrl or Shift counts as the modifier for every shortcut.
+        ' A form only sees keys pressed in its child controls when KeyPreview is set. Alt or Ctrl
+        ' counts as the modifier for every shortcut.
         Try
 
 
             'Save
-            If e.KeyCode = Keys.P AndAlso (e.Alt OrElse e.Control OrElse e.Shift) Then
+            If e.KeyCode = Keys.P AndAlso (e.Alt OrElse e.Control) Then
 
                 ' Here the empty-cart check comes before the invoice row is created, so an empty
                 ' cart writes nothing.
@@ -373,7 +373,7 @@ Partial Public Class Sales_Form
 
 
                 'Only Save
-            ElseIf e.KeyCode = Keys.S AndAlso (e.Alt OrElse e.Control OrElse e.Shift) Then
+            ElseIf e.KeyCode = Keys.S AndAlso (e.Alt OrElse e.Control) Then
                 ' This path is the same save as the P shortcut without the print step. Changes to
                 ' the discount or VAT rules must be made in all three copies.
                 If Sales_TableDataGridView.RowCount = 0 Then : Exit Sub
@@ -490,11 +490,11 @@ Partial Public Class Sales_Form
                 Txt_Ins_Discount.Text = CStr(0)
 
 
-            ElseIf e.KeyCode = Keys.M AndAlso (e.Alt OrElse e.Control OrElse e.Shift) Then
+            ElseIf e.KeyCode = Keys.M AndAlso (e.Alt OrElse e.Control) Then
                 ComboPay_Method.Focus()
-            ElseIf e.KeyCode = Keys.D AndAlso (e.Alt OrElse e.Control OrElse e.Shift) Then
+            ElseIf e.KeyCode = Keys.D AndAlso (e.Alt OrElse e.Control) Then
                 Txt_Ins_Discount.Focus()
-            ElseIf e.KeyCode = Keys.C AndAlso (e.Alt OrElse e.Control OrElse e.Shift) Then
+            ElseIf e.KeyCode = Keys.C AndAlso (e.Alt OrElse e.Control) Then
                 ' The group box is resized before focus moves into it.
                 GroupBox3.Size = New System.Drawing.Point(207, 164)
                 Txt_Cus_Mob.Focus()

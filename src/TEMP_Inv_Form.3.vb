@@ -154,6 +154,7 @@ Partial Public Class Temp_Inv_Form
                     Sales_TableDataGridView.DataSource = Sales_TableBindingSource
 
                     Sales_SumsTableAdapter.Fill(Me.MainDataSet.Sales_Sums)
+                    Sales_SumsTableAdapter.FillBy(Me.MainDataSet.Sales_Sums, Inv_ID)
                     ' Setting a non-empty value first makes sure TextChanged fires with the empty
                     ' text even when the box was already empty.
                     Txt_Ent_Item_Code.Text = "1a"
@@ -274,6 +275,28 @@ Partial Public Class Temp_Inv_Form
             MessageBox.Show(ex.Message)
 
 
+        End Try
+    End Sub
+
+    'shortcut key
+    Protected Overrides Sub OnKeyDown(ByVal e As KeyEventArgs)
+        ' A form only sees keys pressed in its child controls when KeyPreview is set. Alt or Ctrl
+        ' counts as the modifier for every shortcut.
+        Try
+            If e.KeyCode = Keys.S AndAlso (e.Alt OrElse e.Control) Then
+                Btn_Save.PerformClick()
+            ElseIf e.KeyCode = Keys.P AndAlso (e.Alt OrElse e.Control) Then
+                Button1.PerformClick()
+            ElseIf e.KeyCode = Keys.M AndAlso (e.Alt OrElse e.Control) Then
+                ComboPay_Method.Focus()
+            ElseIf e.KeyCode = Keys.D AndAlso (e.Alt OrElse e.Control) Then
+                Txt_Ins_Discount.Focus()
+            ElseIf e.KeyCode = Keys.C AndAlso (e.Alt OrElse e.Control) Then
+                GroupBox3.Size = New System.Drawing.Point(207, 164)
+                Txt_Cus_Mob.Focus()
+            End If
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 

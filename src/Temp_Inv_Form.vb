@@ -213,6 +213,7 @@ Partial Public Class Temp_Inv_Form
             Me.Sales_TableTableAdapter.Update(Me.MainDataSet.Sales_Table)
             Me.Sales_TableDataGridView.DataSource = Sales_TableBindingSource
             Me.Sales_SumsTableAdapter.Fill(Me.MainDataSet.Sales_Sums)
+            Me.Sales_SumsTableAdapter.FillBy(Me.MainDataSet.Sales_Sums, Inv_id)
             'This line used to refresh combo
             Txt_Ent_Item_Code.Text = "1a"
             Txt_Ent_Item_Code.Text = ""

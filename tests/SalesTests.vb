@@ -145,10 +145,18 @@ Public Class SalesTests
         My.MySettings.Default.Rep_Print = "POS"
         Run(Sub() sale.Txt_Table_No.Text = "1")
         AddItem(sale, "B1", "1")
+        Run(Sub()
+                Press(sale.Txt_Cus_Name, Keys.S Or Keys.Shift)
+                Press(sale.Txt_Cus_Name, Keys.P Or Keys.Shift)
+            End Sub, 1000)
+        Assert.Equal(1L, Sql("SELECT COUNT(*) FROM Sales_Table WHERE Sell_Status = 'Cart'"))
         Run(Sub() Press(sale.Sales_TableDataGridView, Keys.P Or Keys.Control), 1000)
         Assert.Equal({"Print dialog"}, Messages)
         Assert.Contains("Burger", sale.ReportViewer2.Text)
         Assert.Equal("2", Sql("SELECT MAX(Sell_Inv_ID) FROM Sales_Table"))
+        AddItem(sale, "P1", "1")
+        Run(Sub() Press(sale.Txt_Cus_Name, Keys.S Or Keys.Control))
+        Assert.Equal("3", Sql("SELECT Sell_Inv_ID FROM Sales_Table WHERE Sell_Status = 'Sell' AND Sell_Pro_Code = 'P1' AND Sell_Qty = 1"))
     End Sub
 
     <Fact>

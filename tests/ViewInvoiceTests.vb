@@ -46,6 +46,35 @@ Public Class ViewInvoiceTests
     End Sub
 
     <Fact>
+    Public Sub AddedLinesKeepTheInvoicesTotalsAndDiscount()
+        Dim view = OpenInvoice()
+        Run(Sub()
+                view.Txt_Ins_Discount.Text = "20"
+                view.Btn_Save.PerformClick()
+            End Sub)
+        Run(Sub()
+                view.Txt_Table_No.Text = "4"
+                view.Txt_Ent_Item_Code.Text = "B1"
+                view.Txt_Qty.Text = "1"
+                view.Btn_Add_Cart.PerformClick()
+            End Sub)
+        Run(Sub()
+                Assert.Equal(250D, CDec(view.Txt_Sum.Text))
+                Assert.Equal(20D, CDec(view.Txt_Ins_Discount.Text))
+                view.Txt_Ent_Item_Code.Text = "P1"
+                view.Txt_Qty.Text = "1"
+                Press(view.Txt_Qty, Keys.Enter)
+            End Sub)
+        Run(Sub()
+                Assert.Equal(350D, CDec(view.Txt_Sum.Text))
+                Assert.Equal(20D, CDec(view.Txt_Ins_Discount.Text))
+                view.Btn_Save.PerformClick()
+            End Sub)
+        Assert.Equal(20D, Math.Round(CDec(Sql("SELECT SUM(Sell_Ist_Disc) FROM Sales_Table WHERE Sell_Inv_ID = '2'")), 2))
+        Assert.Empty(Messages)
+    End Sub
+
+    <Fact>
     Public Sub RemovedLinesLeaveTheInvoice()
         Dim view = OpenInvoice()
         Run(Sub() view.Btn_Remove.PerformClick())
@@ -75,6 +104,24 @@ Public Class ViewInvoiceTests
         Assert.Equal(10D, CDec(Sql("SELECT Sell_Ist_Disc FROM Sales_Table WHERE Sell_Inv_ID = '2' AND Sell_Pro_Code = 'B1'")))
         Assert.Equal(370D, CDec(Sql("SELECT RawTotals FROM Sales_Sums WHERE Sell_Inv_ID = '2'")))
         Assert.Empty(Messages)
+    End Sub
+
+    <Fact>
+    Public Sub ShortcutKeysSaveFocusAndPrint()
+        Dim view = OpenInvoice()
+        Run(Sub()
+                view.Txt_Ins_Discount.Text = "20"
+                Press(view.Txt_Ins_Discount, Keys.S Or Keys.Control)
+                Press(view.Txt_Table_No, Keys.M Or Keys.Control)
+                Assert.Same(view.ComboPay_Method, view.ActiveControl)
+                Press(view.Txt_Table_No, Keys.D Or Keys.Control)
+                Assert.Same(view.Txt_Ins_Discount, view.ActiveControl)
+                Press(view.Txt_Table_No, Keys.C Or Keys.Control Or Keys.Shift)
+                Assert.Same(view.Txt_Cus_Mob, view.ActiveControl)
+            End Sub)
+        Assert.Equal(10D, CDec(Sql("SELECT Sell_Ist_Disc FROM Sales_Table WHERE Sell_Inv_ID = '2' AND Sell_Pro_Code = 'B1'")))
+        Run(Sub() Press(view.Txt_Table_No, Keys.P Or Keys.Control), 1000)
+        Assert.Equal({"Print dialog"}, Messages)
     End Sub
 
     <Fact>

@@ -157,8 +157,21 @@ Namespace Microsoft.Reporting.WinForms
                 Dim nextLine As Integer = 0
                 AddHandler document.PrintPage,
                     Sub(sender, e)
+                        ' Mono draws a printed page in points, not in the hundredths of an inch that
+                        ' its bounds are given in.
+                        If Type.GetType("Mono.Runtime") IsNot Nothing Then e.Graphics.ScaleTransform(0.72F, 0.72F)
                         Dim y As Single = e.MarginBounds.Top
-                        Using font As New Font(FontFamily.GenericMonospace, 8)
+                        ' The type is made smaller until the widest line, with a little slack, fits
+                        ' between the margins; Mono's type grows in steps, so each size is measured.
+                        Dim size As Single = 8.5F
+                        Dim widest As Single
+                        Do
+                            size -= 0.5F
+                            Using measure As New Font(FontFamily.GenericMonospace, size)
+                                widest = _lines.Select(Function(line) e.Graphics.MeasureString(line, measure).Width).DefaultIfEmpty(0).Max() * 1.05F
+                            End Using
+                        Loop While widest > e.MarginBounds.Width AndAlso size > 1
+                        Using font As New Font(FontFamily.GenericMonospace, size)
                             While nextLine < _lines.Count AndAlso y + font.GetHeight(e.Graphics) <= e.MarginBounds.Bottom
                                 e.Graphics.DrawString(_lines(nextLine), font, Brushes.Black, e.MarginBounds.Left, y)
                                 y += font.GetHeight(e.Graphics)
