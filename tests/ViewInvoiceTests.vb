@@ -32,21 +32,7 @@ Public Class ViewInvoiceTests
     End Sub
 
     <Fact>
-    Public Sub AddedLineJoinsTheOpenInvoice()
-        Dim view = OpenInvoice()
-        Run(Sub()
-                view.Txt_Table_No.Text = "4"
-                view.Txt_Ent_Item_Code.Text = "B1"
-                view.Txt_Qty.Text = "1"
-                view.Btn_Add_Cart.PerformClick()
-            End Sub)
-        Assert.Equal(3L, Sql("SELECT COUNT(*) FROM Sales_Table WHERE Sell_Inv_ID = '2' AND Sell_Status = 'Sell' AND Sell_Cus_Name = 'Bob' AND Sell_Pay_Method = 'Cash'"))
-        Run(Sub() Assert.Equal(3, view.Sales_TableDataGridView.RowCount))
-        Assert.Empty(Messages)
-    End Sub
-
-    <Fact>
-    Public Sub AddedLinesKeepTheInvoicesTotalsAndDiscount()
+    Public Sub AddedLinesJoinTheOpenInvoiceAndKeepItsTotals()
         Dim view = OpenInvoice()
         Run(Sub()
                 view.Txt_Ins_Discount.Text = "20"
@@ -58,7 +44,9 @@ Public Class ViewInvoiceTests
                 view.Txt_Qty.Text = "1"
                 view.Btn_Add_Cart.PerformClick()
             End Sub)
+        Assert.Equal(3L, Sql("SELECT COUNT(*) FROM Sales_Table WHERE Sell_Inv_ID = '2' AND Sell_Status = 'Sell' AND Sell_Cus_Name = 'Bob' AND Sell_Pay_Method = 'Cash'"))
         Run(Sub()
+                Assert.Equal(3, view.Sales_TableDataGridView.RowCount)
                 Assert.Equal(250D, CDec(view.Txt_Sum.Text))
                 Assert.Equal(20D, CDec(view.Txt_Ins_Discount.Text))
                 view.Txt_Ent_Item_Code.Text = "P1"
