@@ -44,7 +44,9 @@ Public Class Form1
             ' bill.
             Dim mysize As New System.Drawing.Printing.PaperSize("Custom", 240, DataGridView1.Size.Height + 220)
             PrintForm1.PrinterSettings.DefaultPageSettings.PaperSize = mysize
-            ' Printing happens during Load, before the form is shown.
+            ' The form is shown and drawn first, so the capture holds the whole bill.
+            Me.Show()
+            Me.Refresh()
             PrintForm1.Print(Me, Microsoft.VisualBasic.PowerPacks.Printing.PrintForm.PrintOption.FullWindow)
         Catch ex As Exception
             MessageBox.Show(ex.Message)

@@ -32,8 +32,11 @@ Public Class Invoice_Form
 
     Private Sub Sales_TableDataGridView_DataBindingComplete(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewBindingCompleteEventArgs) Handles Sales_TableDataGridView.DataBindingComplete
         Try
-            ' On an empty grid the total boxes keep their previous text.
-            If Sales_TableDataGridView.RowCount = 0 Then Exit Sub
+            ' On an empty grid the total boxes are cleared, not left on the previous invoice.
+            If Sales_TableDataGridView.RowCount = 0 Then
+                Txt_Sum.Text = "" : Txt_Vat.Text = "" : Txt_Discount.Text = "" : Txt_InsDisco.Text = "" : Txt_Total.Text = ""
+                Exit Sub
+            End If
             Dim discount, after_discount, vat, [each], totals, st_discont, sum_quantity, quanty, profites, priceUnit, DiscounOffer As Decimal
             profites = 0
             discount = 0

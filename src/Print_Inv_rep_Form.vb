@@ -26,10 +26,15 @@ Public Class Print_Inv_rep_Form
         Dim R_Parameter As New Microsoft.Reporting.WinForms.ReportParameter("ReportParameter1", txtResult.Text)
         ' Parameters are set before RefreshReport so the rendered report shows the words.
         ReportViewer1.LocalReport.SetParameters(New Microsoft.Reporting.WinForms.ReportParameter() {R_Parameter})
+        ' The report renders asynchronously; RenderingComplete opens the print dialog.
         ReportViewer1.RefreshReport()
 
-        ReportViewer1.PrintDialog()
+    End Sub
 
+    Private Sub ReportViewer1_RenderingComplete(sender As Object, e As Microsoft.Reporting.WinForms.RenderingCompleteEventArgs) Handles ReportViewer1.RenderingComplete
+        ' Page changes and zoom render again, so only the first render prints.
+        RemoveHandler ReportViewer1.RenderingComplete, AddressOf ReportViewer1_RenderingComplete
+        ReportViewer1.PrintDialog()
     End Sub
     Function NumberToWords(ByVal OrigNum As Long) As String
         Dim CroresPart As Int64

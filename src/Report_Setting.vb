@@ -14,7 +14,8 @@ Public Class Report_Setting
 
         '----*****HEADER INFO
         Lbl_Title.Size = New Point(Val(Txt_Title_Width.Text), Val(Txt_Title_Height.Text))
-        Lbl_Title.Font = New Font(Txt_Title_Font_Name.Text, Val(Txt_Title_Font_Size.Text))
+        ' An empty or non-numeric size keeps the title's current size.
+        Lbl_Title.Font = New Font(Txt_Title_Font_Name.Text, If(Val(Txt_Title_Font_Size.Text) > 0, Val(Txt_Title_Font_Size.Text), Lbl_Title.Font.Size))
 
         '-- info
         Lbl_Cont_Info.Size = New Point(Val(Txt_Title_Width.Text), Val(TextBox1.Text))

@@ -6,7 +6,9 @@ Partial Public Class Sales_Form
     'Save Method
     Private Sub Btn_Save_Click(sender As System.Object, e As System.EventArgs) Handles Btn_Save.Click
         Try
-
+            ' An empty cart makes no invoice.
+            If Sales_TableDataGridView.RowCount = 0 Then : Exit Sub
+            End If
             InvoiceID_TableTableAdapter.Fill(DataSet1.InvoiceID_Table)
             InvoiceID_TableBindingSource.AddNew()
             Me.Validate()
@@ -20,10 +22,6 @@ Partial Public Class Sales_Form
             Dim InvoiceIDsWw As Integer
             InvoiceIDsWw = InvoiceIDSRowWw.Item("InvId")
 
-            ' The invoice row has already been written by this point, whether or not the cart has
-            ' lines.
-            If Sales_TableDataGridView.RowCount = 0 Then : Exit Sub
-            End If
             'Get Item Amount
             Dim AllItem_Amount As Integer
             AllItem_Amount = Sales_TableDataGridView.RowCount

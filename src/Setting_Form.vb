@@ -47,8 +47,9 @@ Public Class Setting_Form
             If RadioCart_No.Checked = False Then My.Settings.Direct_Cart = "Yes" Else My.Settings.Direct_Cart = "No"
             If RadioVAT_Yes.Checked = True Then
                 ' An empty rate stops the save here, after Direct_Cart is already set, so the
-                ' later settings and the message are skipped.
+                ' later settings are skipped and the user is told why.
                 If Txt_Vat.Text = "" Then
+                    MsgBox("VAT rate is empty!", MsgBoxStyle.Critical, "Error")
                     Exit Sub
                 Else : My.Settings.Vats = "Yes"
                     My.Settings.Vat_Amo = Txt_Vat.Text

@@ -78,8 +78,8 @@ Partial Public Class Temp_Inv_Form
                     Cus_Info = Convert.ToString(Sales_TableDataGridView.Rows(0).Cells(12).Value)
                     Pay_Method = Convert.ToString(Sales_TableDataGridView.Rows(0).Cells(13).Value)
                     ' The grid is detached while the new row is filled and saved, and rebound
-                    ' further down. If any step in between throws, the catch only shows the
-                    ' message, so the grid stays unbound.
+                    ' further down. If any step in between throws, the catch drops the unsaved row
+                    ' and rebinds the grid.
                     Sales_TableDataGridView.DataSource = Nothing
 
                     Sales_TableBindingSource.AddNew()
@@ -92,9 +92,9 @@ Partial Public Class Temp_Inv_Form
                     Dim Totals_Before_Dis_Tex As Decimal
 
 
-                    ' Val reads leading digits only, so a quantity like "3x" counts as 3 and
-                    ' non-numeric text counts as 0. Example: price 250, quantity 3 gives 750.
-                    Totals_Before_Dis_Tex = Val(Product_Sell_Price) * Val(Txt_Qty.Text)
+                    ' The quantity is read as the number the box accepted, the same value that is
+                    ' saved as the line's quantity. Example: price 250, quantity 3 gives 750.
+                    Totals_Before_Dis_Tex = Val(Product_Sell_Price) * CDec(Txt_Qty.Text)
 
                     Dim Dis_Q1 As Decimal
 
@@ -133,7 +133,7 @@ Partial Public Class Temp_Inv_Form
                     Sell_Pro_NameTextBox.Text = Product_Name
 
                     Sell_StatusTextBox.Text = "Sell"
-                    Sell_QtyTextBox.Text = Txt_Qty.Text
+                    Sell_QtyTextBox.Text = CDec(Txt_Qty.Text)
                     Sell_Table_NoTextBox.Text = Txt_Table_No.Text
                     Sell_Pay_MethodTextBox.Text = Pay_Method
                     Sell_Inv_IDTextBox.Text = Inv_ID
@@ -166,6 +166,9 @@ Partial Public Class Temp_Inv_Form
             End If
         Catch ex As Exception
             MessageBox.Show(ex.Message)
+            Sales_TableBindingSource.CancelEdit()
+            Me.MainDataSet.Sales_Table.RejectChanges()
+            Sales_TableDataGridView.DataSource = Sales_TableBindingSource
         End Try
 
     End Sub

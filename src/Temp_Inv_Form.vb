@@ -157,7 +157,8 @@ Partial Public Class Temp_Inv_Form
             customer_info = Convert.ToString(Sales_TableDataGridView.Rows(0).Cells.Item(12).Value)
             pay_method = Convert.ToString(Sales_TableDataGridView.Rows(0).Cells.Item(13).Value)
             ' The grid stays unbound while the new row is filled and saved; rebinding it
-            ' afterwards raises DataBindingComplete, which recomputes every line.
+            ' afterwards raises DataBindingComplete, which recomputes every line. If a step
+            ' throws, the catch drops the unsaved row and rebinds the grid.
             Sales_TableDataGridView.DataSource = Nothing
 
 
@@ -172,7 +173,7 @@ Partial Public Class Temp_Inv_Form
 
             ' Qty holds price times quantity, not a count: 12.50 x 4 = 50; with a 10 percent offer
             ' the discount is 500 / 100 = 5.
-            Qty = Val(sell_price) * Val(Txt_Qty.Text)
+            Qty = Val(sell_price) * CDec(Txt_Qty.Text)
             t_m = Qty * Offer_Value
             dis_Amout = t_m / 100
             ' VAT applies only when the setting is exactly "Yes" and is charged after the offer
@@ -195,7 +196,7 @@ Partial Public Class Temp_Inv_Form
             Sell_Pro_NameTextBox.Text = prod_Name
             Sell_StatusTextBox.Text = "Sell"
 
-            Sell_QtyTextBox.Text = Txt_Qty.Text
+            Sell_QtyTextBox.Text = CDec(Txt_Qty.Text)
             Sell_Table_NoTextBox.Text = Txt_Table_No.Text
             Sell_Pay_MethodTextBox.Text = pay_method
             Sell_Inv_IDTextBox.Text = Inv_id
@@ -222,6 +223,9 @@ Partial Public Class Temp_Inv_Form
 
         Catch ex As Exception
             MessageBox.Show(ex.Message)
+            Me.Sales_TableBindingSource.CancelEdit()
+            Me.MainDataSet.Sales_Table.RejectChanges()
+            Me.Sales_TableDataGridView.DataSource = Sales_TableBindingSource
         End Try
 
     End Sub

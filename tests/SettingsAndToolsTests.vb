@@ -24,7 +24,7 @@ Public Class SettingsAndToolsTests
                 Assert.True(settings.RadioButton1.Checked)
                 Assert.True(settings.RadioCus_Yes.Checked)
             End Sub)
-        Assert.Equal({"Save Successfully!"}, Messages)
+        Assert.Equal({"VAT rate is empty!", "Save Successfully!"}, Messages)
         Assert.Equal("POS", My.MySettings.Default.Rep_Print)
         Run(Sub()
                 main.NewToolStripMenuItem.PerformClick()
@@ -172,6 +172,21 @@ Public Class SettingsAndToolsTests
         Dim report = view.ReportViewer1.Text
         Assert.Contains("Personal_ads: Order online at our site", report)
         Assert.Contains("In Charge", report)
+    End Sub
+
+    <Fact>
+    Public Sub ReportSettingSavesWithAnEmptyFontSize()
+        NewDatabase()
+        Dim setting As New Report_Setting
+        Run(Sub()
+                setting.Show()
+                Dim size = setting.Lbl_Title.Font.Size
+                setting.Txt_Title_Height.Text = "30"
+                setting.Txt_Title_Font_Size.Text = ""
+                setting.Btn_Save.PerformClick()
+                Assert.Equal(size, setting.Lbl_Title.Font.Size)
+                Assert.Equal(40, setting.Lbl_Cont_Info.Top)
+            End Sub)
     End Sub
 
     <Fact>

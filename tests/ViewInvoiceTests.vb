@@ -63,6 +63,56 @@ Public Class ViewInvoiceTests
     End Sub
 
     <Fact>
+    Public Sub ALineTheDatabaseRefusesLeavesTheInvoiceWorking()
+        Dim view = OpenInvoice()
+        Sql("CREATE TRIGGER refuse BEFORE INSERT ON Sales_Table BEGIN SELECT RAISE(FAIL, 'disk is full'); END")
+        Run(Sub()
+                view.Txt_Ent_Item_Code.Text = "B1"
+                view.Txt_Qty.Text = "1"
+                view.Btn_Add_Cart.PerformClick()
+                Assert.Equal(2, view.Sales_TableDataGridView.RowCount)
+                view.Txt_Ent_Item_Code.Text = "B1"
+                view.Txt_Qty.Text = "1"
+                Press(view.Txt_Qty, Keys.Enter)
+                Assert.Equal(2, view.Sales_TableDataGridView.RowCount)
+                Assert.Equal(200D, CDec(view.Txt_Sum.Text))
+            End Sub)
+        Assert.Equal(2, Messages.Count)
+        Assert.All(Messages, Sub(message) Assert.Contains("disk is full", message))
+        Sql("DROP TRIGGER refuse")
+        Run(Sub()
+                view.Txt_Ent_Item_Code.Text = "P1"
+                view.Txt_Qty.Text = "1"
+                view.Btn_Add_Cart.PerformClick()
+                Assert.Equal(3, view.Sales_TableDataGridView.RowCount)
+            End Sub)
+        Assert.Equal(3L, Sql("SELECT COUNT(*) FROM Sales_Table WHERE Sell_Inv_ID = '2'"))
+    End Sub
+
+    <Fact>
+    Public Sub InvoiceFormClearsItsTotalsForAnInvoiceWithNoLines()
+        StartAsAdmin()
+        AddProducts()
+        AddSoldLine(1, "P1", 2)
+        AddSoldLine(2, "B1", 1)
+        Dim invoices As New Invoice_Form
+        Dim pick = Sub(index As Integer)
+                       invoices.ListBox1.SelectedIndex = index
+                       invoices.GetType().GetMethod("OnMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(invoices.ListBox1, {New MouseEventArgs(MouseButtons.Left, 1, 5, 20, 0)})
+                   End Sub
+        Run(Sub()
+                invoices.Show()
+                pick(0)
+                Assert.Equal(200D, CDec(invoices.Txt_Sum.Text))
+                Sql("DELETE FROM Sales_Table WHERE Sell_Inv_ID = '2'")
+                pick(1)
+                Assert.Equal(0, invoices.Sales_TableDataGridView.RowCount)
+                Assert.Equal("", invoices.Txt_Sum.Text)
+                Assert.Equal("", invoices.Txt_Total.Text)
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub RemovedLinesLeaveTheInvoice()
         Dim view = OpenInvoice()
         Run(Sub() view.Btn_Remove.PerformClick())
