@@ -126,11 +126,16 @@ Public Module Steps
         Run(Sub()
                 main.PrintToolStripMenuItem.PerformClick()
                 view = My.MyProject.Forms.Temp_Inv_Form
-                view.ListBox1.SelectedIndex = index
-                view.GetType().GetMethod("OnMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(view.ListBox1, {New MouseEventArgs(MouseButtons.Left, 1, 5, 20, 0)})
+                ClickItem(view.ListBox1, index)
             End Sub)
         Return view
     End Function
+
+    ''' <summary>A mouse click on the item at that place in the list.</summary>
+    Public Sub ClickItem(ByVal list As ListBox, ByVal index As Integer)
+        list.SelectedIndex = index
+        list.GetType().GetMethod("OnMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(list, {New MouseEventArgs(MouseButtons.Left, 1, 5, 20, 0)})
+    End Sub
 
     ''' <summary>A user with the role given, straight into the database.</summary>
     Public Sub AddUser(ByVal userId As String, ByVal role As String)

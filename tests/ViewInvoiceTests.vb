@@ -96,16 +96,12 @@ Public Class ViewInvoiceTests
         AddSoldLine(1, "P1", 2)
         AddSoldLine(2, "B1", 1)
         Dim invoices As New Invoice_Form
-        Dim pick = Sub(index As Integer)
-                       invoices.ListBox1.SelectedIndex = index
-                       invoices.GetType().GetMethod("OnMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(invoices.ListBox1, {New MouseEventArgs(MouseButtons.Left, 1, 5, 20, 0)})
-                   End Sub
         Run(Sub()
                 invoices.Show()
-                pick(0)
+                ClickItem(invoices.ListBox1, 0)
                 Assert.Equal(200D, CDec(invoices.Txt_Sum.Text))
                 Sql("DELETE FROM Sales_Table WHERE Sell_Inv_ID = '2'")
-                pick(1)
+                ClickItem(invoices.ListBox1, 1)
                 Assert.Equal(0, invoices.Sales_TableDataGridView.RowCount)
                 Assert.Equal("", invoices.Txt_Sum.Text)
                 Assert.Equal("", invoices.Txt_Total.Text)
