@@ -11,7 +11,7 @@ Public Class Database_Form
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
         Try
             ' 36 is Yes/No buttons plus question icon; only Yes removes anything.
-            If MsgBox("You are sure!", 36, "Remove") = vbYes Then
+            If MsgBox("You are sure!", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Remove") = vbYes Then
                 ' With no rows this throws, and the catch shows its message.
                 Sales_TableBindingSource.RemoveCurrent()
                 Me.Validate()

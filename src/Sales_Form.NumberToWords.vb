@@ -1,5 +1,3 @@
-Imports System.Data.SqlServerCe
-Imports Microsoft.VisualBasic.PowerPacks
 Partial Public Class Sales_Form
     Inherits System.Windows.Forms.Form
 

@@ -37,7 +37,6 @@ Partial Public Class Sales_Form
                 Ist_Part_Val = Total_Ist_Disc / Total_Row
             End If
 
-            Dim totals_val As Decimal
             Dim tax_val As Decimal
             Dim percent_val As Decimal
             Dim dis_val As Decimal
@@ -165,7 +164,7 @@ Partial Public Class Sales_Form
                 Me.ReportViewer1.LocalReport.SetParameters(New ReportParameter() {param2})
                 If My.Settings.Show_inCherge = "Yes" Then
                     Dim In_Charge_Data As String
-                    In_Charge_Data = "----------------------------------" + Chr(10) + Chr(13) + "In Charge"
+                    In_Charge_Data = "----------------------------------" + vbLf + vbCr + "In Charge"
                     Dim param4 As New ReportParameter("In_Charge_Parameter", In_Charge_Data)
                     Me.ReportViewer1.LocalReport.SetParameters(New ReportParameter() {param4})
                 End If

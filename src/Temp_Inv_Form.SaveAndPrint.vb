@@ -1,12 +1,6 @@
-Imports Restaurant_Master_Pro.MessageClass
-Imports Restaurant_Master_Pro.SendMailClass
-Imports Restaurant_Master_Pro.SMSClass
-Imports Restaurant_Master_Pro.ModelClass
-Imports System.Data.SqlServerCe
 Imports System.Data.Sql
 Imports System.Net.Mail
 Imports System.Security.Cryptography
-Imports Restaurant_Master_Pro.DataClass
 Imports Microsoft.Reporting.WinForms
 Imports Restaurant_Master_Pro.Temp_Inv_Form
 

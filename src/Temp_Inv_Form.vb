@@ -64,7 +64,7 @@ Partial Public Class Temp_Inv_Form
         Dim Offer_value As Decimal
         Dim Prod_Code, prod_Name As String
         Dim Prod_ID As UInt64
-        Dim purchase_price, sell_price As Decimal
+        Dim sell_price As Decimal
         Dim Products_Row As DataRowView
 
 
@@ -105,11 +105,10 @@ Partial Public Class Temp_Inv_Form
     End Sub
 
     Private Sub Btn_Add_Cart_Click(sender As Object, e As EventArgs) Handles Btn_Add_Cart.Click
-        Dim table_No As String
         Dim Offer_Value, dis_Amout As Decimal
         Dim Prod_Code, prod_Name As String
         Dim Prod_ID As UInt64
-        Dim purchase_price, sell_price, Qty, Totals, Tax_Amo, Vat_Percent, Tax_Res, v_m, t_m As Decimal
+        Dim sell_price, Qty, Tax_Amo, Vat_Percent, Tax_Res, v_m, t_m As Decimal
         Dim Products_Row As DataRowView
         Dim Inv_id, customer_name, customer_info, customer_mobile, pay_method As Object
 
@@ -234,8 +233,7 @@ Partial Public Class Temp_Inv_Form
     Private Sub Sales_TableDataGridView_DataBindingComplete(sender As Object, e As DataGridViewBindingCompleteEventArgs) Handles Sales_TableDataGridView.DataBindingComplete
         Dim Offer_Percent, Offer_Percent2, totals_Result, tots2, SecondQty, SecondSellPrice As Decimal
         Dim rows_Count, i2 As Integer
-        Dim Firstqty, FirstSellPrice As Decimal
-        Dim Tot, Tot2, Vat_Percent, Tax_Amo, Tax_Res, totals_Result2, Qty, vp2, Vat_Percent2 As Decimal
+        Dim Tot, Tot2, Vat_Percent, Tax_Amo, Tax_Res, totals_Result2, vp2, Vat_Percent2 As Decimal
         Try
             rows_Count = Sales_TableDataGridView.RowCount
             Dim dis_first_Row As Decimal = 0
@@ -339,8 +337,7 @@ Partial Public Class Temp_Inv_Form
     Private Sub Sales_TableDataGridView_CellEndEdit(sender As Object, e As DataGridViewCellEventArgs) Handles Sales_TableDataGridView.CellEndEdit
         Dim Offer_Percent, Offer_Percent2, totals_Result, tots2, SecondQty, SecondSellPrice As Decimal
         Dim rows_Count, i2 As Integer
-        Dim Firstqty, FirstSellPrice As Decimal
-        Dim Tot, Tot2, Vat_Percent, Tax_Amo, Tax_Res, totals_Result2, Qty, vp2, Vat_Percent2 As Decimal
+        Dim Tot, Tot2, Vat_Percent, Tax_Amo, Tax_Res, totals_Result2, vp2, Vat_Percent2 As Decimal
         Try
             ' Clears any error left by CellValidating once the edit is accepted.
             Sales_TableDataGridView.Rows(e.RowIndex).ErrorText = String.Empty

@@ -31,32 +31,32 @@ Public Class User_Reg_Form
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Try
             If Txt_Name.Text = "" Then
-                MsgBox("Name is empty?", 16, "Error")
+                MsgBox("Name is empty?", MsgBoxStyle.Critical, "Error")
                 Exit Sub
             End If
             If Txt_UserID.Text = "" Then
-                MsgBox("User ID is empty?", 16, "Error")
+                MsgBox("User ID is empty?", MsgBoxStyle.Critical, "Error")
                 Exit Sub
             End If
             If Txt_Pass1.Text = "" Then
-                MsgBox("Password is empty?", 16, "Error")
+                MsgBox("Password is empty?", MsgBoxStyle.Critical, "Error")
                 Exit Sub
             End If
             If Txt_Pass2.Text = "" Then
-                MsgBox("Re:Password is empty?", 16, "Error")
+                MsgBox("Re:Password is empty?", MsgBoxStyle.Critical, "Error")
                 Exit Sub
             End If
             If Txt_Qus.Text = "" Then
-                MsgBox("Recovery Question is empty?", 16, "Error")
+                MsgBox("Recovery Question is empty?", MsgBoxStyle.Critical, "Error")
                 Exit Sub
             End If
             If Txt_Ans.Text = "" Then
-                MsgBox("Recovery Answer is empty?", 16, "Error")
+                MsgBox("Recovery Answer is empty?", MsgBoxStyle.Critical, "Error")
                 Exit Sub
             End If
             If Txt_Pass1.Text = Txt_Pass2.Text Then
             Else
-                MsgBox("Not Match Password and Re: Passwords?", 16, "Error")
+                MsgBox("Not Match Password and Re: Passwords?", MsgBoxStyle.Critical, "Error")
                 Exit Sub
             End If
             User_TableBindingSource.AddNew()
@@ -71,7 +71,7 @@ Public Class User_Reg_Form
             Me.Validate()
             Me.User_TableBindingSource.EndEdit()
             Me.User_TableTableAdapter.Update(Me.DataSet1.User_Table)
-            MsgBox("Create New user successfully!", 64, "Save")
+            MsgBox("Create New user successfully!", MsgBoxStyle.Information, "Save")
             Txt_UserID.Text = ""
             Txt_Pass1.Text = ""
             Txt_Pass2.Text = ""
@@ -88,7 +88,7 @@ Public Class User_Reg_Form
     Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
         Try
             If User_IDLabel2.Text = "Admin" Then Exit Sub
-            If MsgBox("Do you want to remove the current user?", 32 + 4, "Remove") = MsgBoxResult.Yes Then
+            If MsgBox("Do you want to remove the current user?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Remove") = MsgBoxResult.Yes Then
                 Me.User_TableBindingSource.RemoveCurrent()
                 Me.Validate()
                 Me.User_TableBindingSource.EndEdit()
@@ -134,26 +134,26 @@ Public Class User_Reg_Form
                 A = "admin"
             End If
             If U_NameTextBox1.Text = "" Then
-                MsgBox("Name is empty?", 16, "Error")
+                MsgBox("Name is empty?", MsgBoxStyle.Critical, "Error")
                 Exit Sub
             End If
             If U_PassTextBox1.Text = "" Then
-                MsgBox("Password is empty?", 16, "Error")
+                MsgBox("Password is empty?", MsgBoxStyle.Critical, "Error")
                 Exit Sub
             End If
             If U_QusTextBox1.Text = "" Then
-                MsgBox("Recovery Question is empty?", 16, "Error")
+                MsgBox("Recovery Question is empty?", MsgBoxStyle.Critical, "Error")
                 Exit Sub
             End If
             If U_AnsTextBox1.Text = "" Then
-                MsgBox("Recovery Answer is empty?", 16, "Error")
+                MsgBox("Recovery Answer is empty?", MsgBoxStyle.Critical, "Error")
                 Exit Sub
             End If
             U_RoleTextBox.Text = A
             Me.Validate()
             Me.User_TableBindingSource.EndEdit()
             Me.User_TableTableAdapter.Update(Me.DataSet1.User_Table)
-            MsgBox("Data Update successfully!", 64, "Update")
+            MsgBox("Data Update successfully!", MsgBoxStyle.Information, "Update")
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         End Try
