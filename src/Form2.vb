@@ -55,8 +55,8 @@ Public Class Form2
             PrintForm1.PrinterSettings.DefaultPageSettings.Margins.Bottom = 0
 
             ' PaperSize takes hundredths of an inch, so 3 rows give a 240 by 298 page.
-            Dim paskustom As New System.Drawing.Printing.PaperSize("Custom", 240, DataGridView1.Size.Height + 220)
-            PrintForm1.PrinterSettings.DefaultPageSettings.PaperSize = paskustom
+            Dim mysize As New System.Drawing.Printing.PaperSize("Custom", 240, DataGridView1.Size.Height + 220)
+            PrintForm1.PrinterSettings.DefaultPageSettings.PaperSize = mysize
             PrintForm1.Print(Me, PrintForm.PrintOption.ClientAreaOnly)
         Catch ex As Exception
             MessageBox.Show(ex.Message)

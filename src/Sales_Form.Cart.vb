@@ -193,7 +193,7 @@ Partial Public Class Sales_Form
             Dim sum_total As Decimal = 0
             Dim price As Decimal = 0
             Dim qt As Decimal = 0
-            Dim dysub As Decimal = 0
+            Dim line_total As Decimal = 0
             Dim discount As Decimal = 0
             Dim discount_persent As Decimal = 0
             Dim discount_value As Decimal = 0
@@ -209,14 +209,14 @@ Partial Public Class Sales_Form
             For i As Integer = 0 To Sales_TableDataGridView.Rows.Count - 1
                 price = Convert.ToDecimal(Sales_TableDataGridView.Rows(i).Cells(2).Value)
                 qt = Convert.ToDecimal(Sales_TableDataGridView.Rows(i).Cells(3).Value)
-                dysub = price * qt
+                line_total = price * qt
 
-                Sales_TableDataGridView.Rows(i).Cells(4).Value = dysub
+                Sales_TableDataGridView.Rows(i).Cells(4).Value = line_total
                 sum_total += Convert.ToDecimal(Sales_TableDataGridView.Rows(i).Cells(4).Value)
 
 
                 discount_persent = Convert.ToDecimal(Sales_TableDataGridView.Rows(i).Cells(5).Value)
-                discount = dysub * discount_persent
+                discount = line_total * discount_persent
                 discount_value = discount / 100
 
                 Sales_TableDataGridView.Rows(i).Cells(6).Value = discount_value
@@ -225,7 +225,7 @@ Partial Public Class Sales_Form
                 ' The extra discount is shared equally across lines only to lower the VAT base.
                 ' Example: price 12.50, qty 4 gives 50; 10% gives 5; an extra 30 over 3 lines
                 ' gives 10; pretax 35; at VAT 5 the tax is 1.75.
-                pretax = dysub - discount_value - divided1
+                pretax = line_total - discount_value - divided1
                 ' With VAT off, column 7 keeps whatever value it already holds and the VAT total
                 ' stays 0.
                 If My.Settings.Vats = "Yes" Then
@@ -312,7 +312,7 @@ Partial Public Class Sales_Form
             Dim sum_total As Decimal = 0
             Dim price As Decimal = 0
             Dim qt As Decimal = 0
-            Dim dysub As Decimal = 0
+            Dim line_total As Decimal = 0
             Dim discount As Decimal = 0
             Dim discount_persent As Decimal = 0
             Dim discount_value As Decimal = 0
@@ -328,20 +328,20 @@ Partial Public Class Sales_Form
             For i As Integer = 0 To Sales_TableDataGridView.Rows.Count - 1
                 price = Convert.ToDecimal(Sales_TableDataGridView.Rows(i).Cells(2).Value)
                 qt = Convert.ToDecimal(Sales_TableDataGridView.Rows(i).Cells(3).Value)
-                dysub = price * qt
+                line_total = price * qt
 
-                Sales_TableDataGridView.Rows(i).Cells(4).Value = dysub
+                Sales_TableDataGridView.Rows(i).Cells(4).Value = line_total
                 sum_total += Convert.ToDecimal(Sales_TableDataGridView.Rows(i).Cells(4).Value)
 
 
                 discount_persent = Convert.ToDecimal(Sales_TableDataGridView.Rows(i).Cells(5).Value)
-                discount = dysub * discount_persent
+                discount = line_total * discount_persent
                 discount_value = discount / 100
 
                 Sales_TableDataGridView.Rows(i).Cells(6).Value = discount_value
                 sum_discount += Convert.ToDecimal(Sales_TableDataGridView.Rows(i).Cells(6).Value)
 
-                pretax = dysub - discount_value - divided1
+                pretax = line_total - discount_value - divided1
                 If My.Settings.Vats = "Yes" Then
                     taxvalue = pretax * vat_x
                     taxvalue = taxvalue / 100
@@ -448,9 +448,9 @@ Partial Public Class Sales_Form
                 ' and the stock label is cleared.
                 Product_Sum_PurchaseTableAdapter.FillBy_ProID(Me.MainDataSet.Product_Sum_Purchase, proid)
 
-                Dim row_sum_purz As DataRowView
-                row_sum_purz = CType(Product_Sum_PurchaseBindingSource.Current, DataRowView)
-                If IsDBNull(row_sum_purz.Item("Pur_Qty")) Then
+                Dim row_sum_pur As DataRowView
+                row_sum_pur = CType(Product_Sum_PurchaseBindingSource.Current, DataRowView)
+                If IsDBNull(row_sum_pur.Item("Pur_Qty")) Then
                     Label9.Text = ""
                     Exit Sub
                 Else
@@ -463,14 +463,14 @@ Partial Public Class Sales_Form
                         Exit Sub
                     Else
 
-                        Dim row_sum_sellz As DataRowView
+                        Dim row_sum_sell As DataRowView
                         Dim qtysell As Long
-                        row_sum_sellz = CType(Product_Sum_SellBindingSource.Current, DataRowView)
-                        qtysell = row_sum_sellz.Item("Sell_Qty")
+                        row_sum_sell = CType(Product_Sum_SellBindingSource.Current, DataRowView)
+                        qtysell = row_sum_sell.Item("Sell_Qty")
 
                         '*****************Catch Purchase Sum "Paid" Qty Start 
                         Dim qtypurcs As Long
-                        qtypurcs = row_sum_purz.Item("Pur_Qty")
+                        qtypurcs = row_sum_pur.Item("Pur_Qty")
                         '*****************Catch Purchase Sum "Paid" Qty  End.
 
                         Dim DQty As Long

@@ -15,12 +15,12 @@ Partial Public Class Sales_Form
             InvoiceID_TableBindingSource.EndEdit()
             InvoiceID_TableTableAdapter.Update(DataSet1.InvoiceID_Table)
 
-            Dim InvoiceIDSRowWw As DataRowView
+            Dim NewInvoiceRow As DataRowView
             ' Current is the row just added by AddNew, so every cart line below is stamped with
             ' this row's InvId.
-            InvoiceIDSRowWw = DirectCast(InvoiceID_TableBindingSource.Current, DataRowView)
-            Dim InvoiceIDsWw As Integer
-            InvoiceIDsWw = InvoiceIDSRowWw.Item("InvId")
+            NewInvoiceRow = DirectCast(InvoiceID_TableBindingSource.Current, DataRowView)
+            Dim NewInvoiceID As Integer
+            NewInvoiceID = NewInvoiceRow.Item("InvId")
 
             'Get Item Amount
             Dim AllItem_Amount As Integer
@@ -31,14 +31,14 @@ Partial Public Class Sales_Form
             If Txt_Ins_Discount.Text = "" Then
                 ItemDis = 0
             Else : ItemDis = 0
-                Dim DDD As Decimal = 0
+                Dim Invoice_Discount As Decimal = 0
                 ' Val reads only the leading numeric part of the text, so "12abc" gives 12 and
                 ' text with no leading number gives 0.
-                DDD = CDec(Val(Txt_Ins_Discount.Text))
+                Invoice_Discount = CDec(Val(Txt_Ins_Discount.Text))
                 ' The invoice discount is split evenly per cart line, not per unit. For example,
                 ' 30 over 3 lines gives 10 on every line, whatever each line's quantity. The check
                 ' above keeps the divisor at least 1.
-                ItemDis = DDD / AllItem_Amount
+                ItemDis = Invoice_Discount / AllItem_Amount
             End If
 
             Sales_TableTableAdapter.Fill(MainDataSet.Sales_Table)
@@ -66,7 +66,7 @@ Partial Public Class Sales_Form
 
                 CurrentRowView.Item("Sell_Pay_Method") = ComboPay_Method.Text
                 CurrentRowView.Item("Sell_Status") = "Sell"
-                CurrentRowView.Item("Sell_Inv_ID") = InvoiceIDsWw
+                CurrentRowView.Item("Sell_Inv_ID") = NewInvoiceID
                 CurrentRowView.Item("Sell_Ist_Disc") = ItemDis
                 Dim Sell_Price As Decimal = CDec(CurrentRowView.Item("Sell_Price"))
                 ' CInt rounds a fractional quantity to the nearest even whole number, so 2.5
@@ -87,14 +87,14 @@ Partial Public Class Sales_Form
                 If CurrentRowView.Item("Sell_Discount") = 0 Then
                     CurrentRowView.Item("Sell_Discount") = 0
                 Else : 
-                    Dim D As Decimal = CDec(CurrentRowView.Item("Sell_Discount"))
+                    Dim Disc_Percent As Decimal = CDec(CurrentRowView.Item("Sell_Discount"))
                     Dim x As Decimal = CDec(CurrentRowView.Item("Sell_Price"))
                     Dim y As Integer = CInt(CurrentRowView.Item("Sell_Qty"))
                     Disc = x * y
-                    Dim DDDisc As Decimal = 0
+                    Dim Disc_By_Percent As Decimal = 0
                     Dim MainDisc As Decimal = 0
-                    DDDisc = Disc * D
-                    MainDisc = DDDisc / 100
+                    Disc_By_Percent = Disc * Disc_Percent
+                    MainDisc = Disc_By_Percent / 100
                     CurrentRowView.Item("Sell_Discount") = MainDisc
                 End If
 
@@ -103,17 +103,17 @@ Partial Public Class Sales_Form
                 ' turned into an amount just above. For example, (100 - 10 - 10) * Vat_Amo 15 /
                 ' 100 = 12. Any Vats value other than "Yes" stores 0.
                 If My.Settings.Vats = "Yes" Then
-                    Dim Z As Decimal = 0
-                    Dim ZZ As Decimal = 0
+                    Dim Tax_By_Rate As Decimal = 0
+                    Dim Tax_Amount As Decimal = 0
                     Dim x As Decimal = CDec(CurrentRowView.Item("Sell_Price"))
                     Dim y As Integer = CInt(CurrentRowView.Item("Sell_Qty"))
                     Disc = x * y
-                    Dim G As Decimal = CDec(CurrentRowView.Item("Sell_Discount"))
-                    Disc = Disc - G - ItemDis
-                    Dim Zzz As Decimal = My.Settings.Vat_Amo
-                    Z = Disc * Zzz
-                    ZZ = Z / 100
-                    CurrentRowView.Item("Sell_TAX") = ZZ
+                    Dim Line_Discount As Decimal = CDec(CurrentRowView.Item("Sell_Discount"))
+                    Disc = Disc - Line_Discount - ItemDis
+                    Dim Vat_Rate As Decimal = My.Settings.Vat_Amo
+                    Tax_By_Rate = Disc * Vat_Rate
+                    Tax_Amount = Tax_By_Rate / 100
+                    CurrentRowView.Item("Sell_TAX") = Tax_Amount
                 Else : CurrentRowView.Item("Sell_TAX") = 0
                 End If
 
@@ -139,7 +139,7 @@ Partial Public Class Sales_Form
             Txt_Cus_Mob.Text = ""
             ' Resetting to "0" rather than empty still gives a discount of 0 on the next save,
             ' because Val reads 0.
-            Txt_Ins_Discount.Text = CStr(0)
+            Txt_Ins_Discount.Text = "0"
         Catch ex As Exception
             ' Any failure in the steps above only shows its message. Adapter updates that ran
             ' before the failure are not undone here.
@@ -169,10 +169,10 @@ Partial Public Class Sales_Form
                 InvoiceID_TableBindingSource.EndEdit()
                 InvoiceID_TableTableAdapter.Update(DataSet1.InvoiceID_Table)
 
-                Dim InvoiceIDSRowWw As DataRowView
-                InvoiceIDSRowWw = DirectCast(InvoiceID_TableBindingSource.Current, DataRowView)
-                Dim InvoiceIDsWw As Integer
-                InvoiceIDsWw = InvoiceIDSRowWw.Item("InvId")
+                Dim NewInvoiceRow As DataRowView
+                NewInvoiceRow = DirectCast(InvoiceID_TableBindingSource.Current, DataRowView)
+                Dim NewInvoiceID As Integer
+                NewInvoiceID = NewInvoiceRow.Item("InvId")
 
 
                 'Get Item Amount
@@ -186,9 +186,9 @@ Partial Public Class Sales_Form
                 If Txt_Ins_Discount.Text = "" Then
                     ItemDis = 0
                 Else : ItemDis = 0
-                    Dim DDD As Decimal = 0
-                    DDD = CDec(Val(Txt_Ins_Discount.Text))
-                    ItemDis = DDD / AllItem_Amount
+                    Dim Invoice_Discount As Decimal = 0
+                    Invoice_Discount = CDec(Val(Txt_Ins_Discount.Text))
+                    ItemDis = Invoice_Discount / AllItem_Amount
                 End If
 
                 Sales_TableTableAdapter.Fill(MainDataSet.Sales_Table)
@@ -213,7 +213,7 @@ Partial Public Class Sales_Form
 
                     CurrentRowView.Item("Sell_Pay_Method") = ComboPay_Method.Text
                     CurrentRowView.Item("Sell_Status") = "Sell"
-                    CurrentRowView.Item("Sell_Inv_ID") = InvoiceIDsWw
+                    CurrentRowView.Item("Sell_Inv_ID") = NewInvoiceID
                     CurrentRowView.Item("Sell_Ist_Disc") = ItemDis
                     Dim Sell_Price As Decimal = CDec(CurrentRowView.Item("Sell_Price"))
                     Dim Sell_Qty As Integer = CInt(CurrentRowView.Item("Sell_Qty"))
@@ -228,29 +228,29 @@ Partial Public Class Sales_Form
                     If CurrentRowView.Item("Sell_Discount") = 0 Then
                         CurrentRowView.Item("Sell_Discount") = 0
                     Else : 
-                        Dim D As Decimal = CDec(CurrentRowView.Item("Sell_Discount"))
+                        Dim Disc_Percent As Decimal = CDec(CurrentRowView.Item("Sell_Discount"))
                         Dim x As Decimal = CDec(CurrentRowView.Item("Sell_Price"))
                         Dim y As Integer = CInt(CurrentRowView.Item("Sell_Qty"))
                         Disc = x * y
-                        Dim DDDisc As Decimal = 0
+                        Dim Disc_By_Percent As Decimal = 0
                         Dim MainDisc As Decimal = 0
-                        DDDisc = Disc * D
-                        MainDisc = DDDisc / 100
+                        Disc_By_Percent = Disc * Disc_Percent
+                        MainDisc = Disc_By_Percent / 100
                         CurrentRowView.Item("Sell_Discount") = MainDisc
                     End If
 
                     If My.Settings.Vats = "Yes" Then
-                        Dim Z As Decimal = 0
-                        Dim ZZ As Decimal = 0
+                        Dim Tax_By_Rate As Decimal = 0
+                        Dim Tax_Amount As Decimal = 0
                         Dim x As Decimal = CDec(CurrentRowView.Item("Sell_Price"))
                         Dim y As Integer = CInt(CurrentRowView.Item("Sell_Qty"))
                         Disc = x * y
-                        Dim G As Decimal = CDec(CurrentRowView.Item("Sell_Discount"))
-                        Disc = Disc - G - ItemDis
-                        Dim Zzz As Decimal = My.Settings.Vat_Amo
-                        Z = Disc * Zzz
-                        ZZ = Z / 100
-                        CurrentRowView.Item("Sell_TAX") = ZZ
+                        Dim Line_Discount As Decimal = CDec(CurrentRowView.Item("Sell_Discount"))
+                        Disc = Disc - Line_Discount - ItemDis
+                        Dim Vat_Rate As Decimal = My.Settings.Vat_Amo
+                        Tax_By_Rate = Disc * Vat_Rate
+                        Tax_Amount = Tax_By_Rate / 100
+                        CurrentRowView.Item("Sell_TAX") = Tax_Amount
                     Else : CurrentRowView.Item("Sell_TAX") = 0
                     End If
 
@@ -273,7 +273,7 @@ Partial Public Class Sales_Form
                 Txt_Cus_Name.Text = ""
                 Txt_Cus_Info.Text = ""
                 Txt_Cus_Mob.Text = ""
-                Txt_Ins_Discount.Text = CStr(0)
+                Txt_Ins_Discount.Text = "0"
 
 
                 'Print
@@ -292,8 +292,8 @@ Partial Public Class Sales_Form
 
                     ' The report and totals are filtered by the invoice number created in this key
                     ' press.
-                    Sales_ReportTableAdapter.FillBy_InvID(DataSet1.Sales_Report, InvoiceIDsWw)
-                    Sales_TotalsTableAdapter.FillBy(DataSet1.Sales_Totals, InvoiceIDsWw)
+                    Sales_ReportTableAdapter.FillBy_InvID(DataSet1.Sales_Report, NewInvoiceID)
+                    Sales_TotalsTableAdapter.FillBy(DataSet1.Sales_Totals, NewInvoiceID)
 
                     ' Grand_TotalTextBox must hold a number here, or CDbl throws after the save
                     ' has already happened. Math.Round uses banker's rounding, so 12.5 gives
@@ -349,8 +349,8 @@ Partial Public Class Sales_Form
 
                     ' The report and totals use the invoice number created in this key press, the
                     ' same one the saved lines carry.
-                    Sales_ReportTableAdapter.FillBy_InvID(DataSet1.Sales_Report, InvoiceIDsWw)
-                    Sales_TotalsTableAdapter.FillBy(DataSet1.Sales_Totals, InvoiceIDsWw)
+                    Sales_ReportTableAdapter.FillBy_InvID(DataSet1.Sales_Report, NewInvoiceID)
+                    Sales_TotalsTableAdapter.FillBy(DataSet1.Sales_Totals, NewInvoiceID)
 
                     txtResult.Text = NumberToWords(CLng(Math.Round(CDbl(Grand_TotalTextBox.Text))))
                     Dim p1 As New ReportParameter("ReportParameter1", txtResult.Text)
@@ -397,10 +397,10 @@ Partial Public Class Sales_Form
                 If Txt_Ins_Discount.Text = "" Then
                     ItemDis = 0
                 Else : ItemDis = 0
-                    Dim DDD As Decimal = 0
-                    DDD = CDec(Val(Txt_Ins_Discount.Text))
+                    Dim Invoice_Discount As Decimal = 0
+                    Invoice_Discount = CDec(Val(Txt_Ins_Discount.Text))
                     ' The cart check above keeps the divisor at least 1.
-                    ItemDis = DDD / AllItem_Amount
+                    ItemDis = Invoice_Discount / AllItem_Amount
                 End If
 
                 Sales_TableTableAdapter.Fill(MainDataSet.Sales_Table)
@@ -442,29 +442,29 @@ Partial Public Class Sales_Form
                     If CurrentRowView.Item("Sell_Discount") = 0 Then
                         CurrentRowView.Item("Sell_Discount") = 0
                     Else : 
-                        Dim D As Decimal = CDec(CurrentRowView.Item("Sell_Discount"))
+                        Dim Disc_Percent As Decimal = CDec(CurrentRowView.Item("Sell_Discount"))
                         Dim x As Decimal = CDec(CurrentRowView.Item("Sell_Price"))
                         Dim y As Integer = CInt(CurrentRowView.Item("Sell_Qty"))
                         Disc = x * y
-                        Dim DDDisc As Decimal = 0
+                        Dim Disc_By_Percent As Decimal = 0
                         Dim MainDisc As Decimal = 0
-                        DDDisc = Disc * D
-                        MainDisc = DDDisc / 100
+                        Disc_By_Percent = Disc * Disc_Percent
+                        MainDisc = Disc_By_Percent / 100
                         CurrentRowView.Item("Sell_Discount") = MainDisc
                     End If
 
                     If My.Settings.Vats = "Yes" Then
-                        Dim Z As Decimal = 0
-                        Dim ZZ As Decimal = 0
+                        Dim Tax_By_Rate As Decimal = 0
+                        Dim Tax_Amount As Decimal = 0
                         Dim x As Decimal = CDec(CurrentRowView.Item("Sell_Price"))
                         Dim y As Integer = CInt(CurrentRowView.Item("Sell_Qty"))
                         Disc = x * y
-                        Dim G As Decimal = CDec(CurrentRowView.Item("Sell_Discount"))
-                        Disc = Disc - G - ItemDis
-                        Dim Zzz As Decimal = My.Settings.Vat_Amo
-                        Z = Disc * Zzz
-                        ZZ = Z / 100
-                        CurrentRowView.Item("Sell_TAX") = ZZ
+                        Dim Line_Discount As Decimal = CDec(CurrentRowView.Item("Sell_Discount"))
+                        Disc = Disc - Line_Discount - ItemDis
+                        Dim Vat_Rate As Decimal = My.Settings.Vat_Amo
+                        Tax_By_Rate = Disc * Vat_Rate
+                        Tax_Amount = Tax_By_Rate / 100
+                        CurrentRowView.Item("Sell_TAX") = Tax_Amount
                     Else : CurrentRowView.Item("Sell_TAX") = 0
                     End If
 
@@ -485,7 +485,7 @@ Partial Public Class Sales_Form
                 Txt_Cus_Name.Text = ""
                 Txt_Cus_Info.Text = ""
                 Txt_Cus_Mob.Text = ""
-                Txt_Ins_Discount.Text = CStr(0)
+                Txt_Ins_Discount.Text = "0"
 
 
             ElseIf e.KeyCode = Keys.M AndAlso (e.Alt OrElse e.Control) Then

@@ -89,18 +89,18 @@ Partial Public Class Temp_Inv_Form
                     Sell_Pro_IDTextBox.Text = ProductID
                     Sell_PriceTextBox.Text = Product_Sell_Price
 
-                    Dim Totals_Before_Dis_Tex As Decimal
+                    Dim Totals_Before_Dis_Tax As Decimal
 
 
                     ' The quantity is read as the number the box accepted, the same value that is
                     ' saved as the line's quantity. Example: price 250, quantity 3 gives 750.
-                    Totals_Before_Dis_Tex = Val(Product_Sell_Price) * CDec(Txt_Qty.Text)
+                    Totals_Before_Dis_Tax = Val(Product_Sell_Price) * CDec(Txt_Qty.Text)
 
                     Dim Dis_Q1 As Decimal
 
                     ' Offer_Value is a percentage. Example: 750 at 10 gives 7500 here and a
                     ' discount of 75 after dividing by 100.
-                    Dis_Q1 = Totals_Before_Dis_Tex * Product_Dis
+                    Dis_Q1 = Totals_Before_Dis_Tax * Product_Dis
 
                     Dim Disc_Q As Decimal
 
@@ -110,15 +110,15 @@ Partial Public Class Temp_Inv_Form
                     ' exactly "Yes". Example: (750 - 75) at 5 gives 33.75.
                     If My.Settings.Vats = "Yes" Then
                         Dim TOTALS_AFTER_DISC As Decimal
-                        TOTALS_AFTER_DISC = Totals_Before_Dis_Tex - Disc_Q
+                        TOTALS_AFTER_DISC = Totals_Before_Dis_Tax - Disc_Q
 
                         Vat_Amo = My.Settings.Vat_Amo
 
-                        Dim TX1 As Decimal
-                        TX1 = TOTALS_AFTER_DISC * Vat_Amo
+                        Dim Tax_By_Rate As Decimal
+                        Tax_By_Rate = TOTALS_AFTER_DISC * Vat_Amo
 
                         Dim tx As Decimal
-                        tx = TX1 / 100
+                        tx = Tax_By_Rate / 100
 
                         Sell_TAXTextBox.Text = tx
                     Else
@@ -141,7 +141,7 @@ Partial Public Class Temp_Inv_Form
                     Sell_Ist_DiscTextBox.Text = 0
                     ' Totals holds the amount before discount and VAT. Discount and tax are kept
                     ' in their own columns.
-                    Sell_TotalsTextBox.Text = Totals_Before_Dis_Tex
+                    Sell_TotalsTextBox.Text = Totals_Before_Dis_Tax
                     Sell_Edit_ValidTextBox.Text = "Yes"
                     Sell_Dis_PercentageTextBox.Text = Product_Dis
                     ' Validate and EndEdit push the bound text boxes into the new row before

@@ -21,9 +21,9 @@ Partial Public Class Temp_Inv_Form
         Dim C_Num As Integer = Sales_TableDataGridView.RowCount
 
 
-        Dim A1 As String
+        Dim Cus_Mob As String
         Dim C_Name As String
-        Dim A2 As String
+        Dim Cus_Info As String
 
 
         Dim Discount As Decimal = Nothing
@@ -41,12 +41,12 @@ Partial Public Class Temp_Inv_Form
         ' customer fields are cleared on every line.
         If Txt_Cus_Name.Text = "" Then
             C_Name = ""
-            A1 = ""
-            A2 = ""
+            Cus_Mob = ""
+            Cus_Info = ""
         Else
             C_Name = Txt_Cus_Name.Text
-            A1 = Txt_Cus_Mob.Text
-            A2 = Txt_Cus_Info.Text
+            Cus_Mob = Txt_Cus_Mob.Text
+            Cus_Info = Txt_Cus_Info.Text
         End If
 
 
@@ -56,9 +56,9 @@ Partial Public Class Temp_Inv_Form
 
         For Y = 0 To Sales_TableBindingSource.Count - 1
             Dim rowView As DataRowView = CType(Sales_TableBindingSource.Current, DataRowView)
-            rowView.Item("Sell_Cus_Mob") = A1
+            rowView.Item("Sell_Cus_Mob") = Cus_Mob
             rowView.Item("Sell_Cus_Name") = C_Name
-            rowView.Item("Sell_Cus_Info") = A2
+            rowView.Item("Sell_Cus_Info") = Cus_Info
             rowView.Item("Sell_Pay_Method") = ComboPay_Method.Text
             ' The per-line share of the invoice discount is stored on each row.
             rowView.Item("Sell_Ist_Disc") = Discount
@@ -82,8 +82,8 @@ Partial Public Class Temp_Inv_Form
 
                 Dim newdiscountprice1 As Decimal = Nothing
                 Dim Post_Sale_Dis As Decimal = Nothing
-                Dim A8 As Decimal = rowView.Item("Sell_Dis_Percentage")
-                newdiscountprice1 = Sellsoriginalprice * A8
+                Dim Dis_Percentage As Decimal = rowView.Item("Sell_Dis_Percentage")
+                newdiscountprice1 = Sellsoriginalprice * Dis_Percentage
                 ' Percentage discount for a line, e.g. 200 × 3 at 10% gives 600 × 10 / 100
                 ' = 60.
                 Post_Sale_Dis = newdiscountprice1 / 100
@@ -196,8 +196,8 @@ Partial Public Class Temp_Inv_Form
                     If My.Settings.Show_inCherge = "Yes" Then
                         ' A separator line followed by the "In Charge" caption on the next line,
                         ' for a signature.
-                        Dim Repst As String = "----------------------------------" + vbLf & vbCr + "In Charge"
-                        Dim ReportParameter5 As New ReportParameter("In_Charge_Parameter", Repst)
+                        Dim incharge As String = "----------------------------------" + vbLf & vbCr + "In Charge"
+                        Dim ReportParameter5 As New ReportParameter("In_Charge_Parameter", incharge)
                         Me.ReportViewer1.LocalReport.SetParameters(New ReportParameter() {ReportParameter5})
                     End If
                     Me.ReportViewer1.RefreshReport()
@@ -260,8 +260,8 @@ Partial Public Class Temp_Inv_Form
                     Me.ReportViewer1.LocalReport.SetParameters(New ReportParameter() {ReportParameter2})
 
                     If My.Settings.Show_inCherge = "Yes" Then
-                        Dim Repst As String = "----------------------------------" + vbLf & vbCr + "In Charge"
-                        Dim ReportParameter5 As New ReportParameter("In_Charge_Parameter", Repst)
+                        Dim incharge As String = "----------------------------------" + vbLf & vbCr + "In Charge"
+                        Dim ReportParameter5 As New ReportParameter("In_Charge_Parameter", incharge)
                         Me.ReportViewer1.LocalReport.SetParameters(New ReportParameter() {ReportParameter5})
                     End If
                     Me.ReportViewer1.RefreshReport()

@@ -105,10 +105,10 @@ Partial Public Class Temp_Inv_Form
     End Sub
 
     Private Sub Btn_Add_Cart_Click(sender As Object, e As EventArgs) Handles Btn_Add_Cart.Click
-        Dim Offer_Value, dis_Amout As Decimal
+        Dim Offer_Value, dis_Amount As Decimal
         Dim Prod_Code, prod_Name As String
         Dim Prod_ID As UInt64
-        Dim sell_price, Qty, Tax_Amo, Vat_Percent, Tax_Res, v_m, t_m As Decimal
+        Dim sell_price, Totals_Before_Dis_Tax, Tax_Amo, Vat_Percent, Tax_Res, Totals_After_Disc, Dis_Q1 As Decimal
         Dim Products_Row As DataRowView
         Dim Inv_id, customer_name, customer_info, customer_mobile, pay_method As Object
 
@@ -170,25 +170,25 @@ Partial Public Class Temp_Inv_Form
             Sell_Pro_IDTextBox.Text = Prod_ID
             Sell_PriceTextBox.Text = sell_price
 
-            ' Qty holds price times quantity, not a count: 12.50 x 4 = 50; with a 10 percent offer
+            ' Totals_Before_Dis_Tax is price times quantity: 12.50 x 4 = 50; with a 10 percent offer
             ' the discount is 500 / 100 = 5.
-            Qty = Val(sell_price) * CDec(Txt_Qty.Text)
-            t_m = Qty * Offer_Value
-            dis_Amout = t_m / 100
+            Totals_Before_Dis_Tax = Val(sell_price) * CDec(Txt_Qty.Text)
+            Dis_Q1 = Totals_Before_Dis_Tax * Offer_Value
+            dis_Amount = Dis_Q1 / 100
             ' VAT applies only when the setting is exactly "Yes" and is charged after the offer
             ' discount: (50 - 5) x 15 / 100 = 6.75.
             If My.Settings.Vats = "Yes" Then
 
-                v_m = Qty - dis_Amout
+                Totals_After_Disc = Totals_Before_Dis_Tax - dis_Amount
                 Vat_Percent = My.Settings.Vat_Amo
 
-                Tax_Res = v_m * Vat_Percent
+                Tax_Res = Totals_After_Disc * Vat_Percent
                 Tax_Amo = Tax_Res / 100
                 Sell_TAXTextBox.Text = Tax_Amo
             Else
                 Sell_TAXTextBox.Text = 0
             End If
-            Sell_DiscountTextBox.Text = dis_Amout
+            Sell_DiscountTextBox.Text = dis_Amount
             Sell_InputerTextBox.Text = My.Settings.InputerID
             Sell_DateTextBox.Text = Date.Today
             Sell_Pro_CodeTextBox.Text = Prod_Code
@@ -202,7 +202,7 @@ Partial Public Class Temp_Inv_Form
             ' New lines start with no share of the extra discount; the grid handlers spread it
             ' later.
             Sell_Ist_DiscTextBox.Text = 0
-            Sell_TotalsTextBox.Text = Qty
+            Sell_TotalsTextBox.Text = Totals_Before_Dis_Tax
             Sell_Edit_ValidTextBox.Text = "Yes"
             Sell_Dis_PercentageTextBox.Text = Offer_Value
 
@@ -233,7 +233,7 @@ Partial Public Class Temp_Inv_Form
     Private Sub Sales_TableDataGridView_DataBindingComplete(sender As Object, e As DataGridViewBindingCompleteEventArgs) Handles Sales_TableDataGridView.DataBindingComplete
         Dim Offer_Percent, Offer_Percent2, totals_Result, tots2, SecondQty, SecondSellPrice As Decimal
         Dim rows_Count, i2 As Integer
-        Dim Tot, Tot2, Vat_Percent, Tax_Amo, Tax_Res, totals_Result2, vp2, Vat_Percent2 As Decimal
+        Dim Tot, Tot2, Vat_Total, Tax_Amo, Tax_Res, totals_Result2, vp2, Vat_Percent As Decimal
         Try
             rows_Count = Sales_TableDataGridView.RowCount
             Dim dis_first_Row As Decimal = 0
@@ -258,10 +258,10 @@ Partial Public Class Temp_Inv_Form
             Offer_Percent = 0
             Totals_Result = 0
             Tot = 0
-            Vat_Percent = 0
+            Vat_Total = 0
             Tax_Res = 0
             Tot2 = 0
-            Vat_Percent2 = My.Settings.Vat_Amo
+            Vat_Percent = My.Settings.Vat_Amo
             totals_Result2 = 0
             vp2 = 0
             Tax_Amo = 0
@@ -282,15 +282,15 @@ Partial Public Class Temp_Inv_Form
                 Tot2 = Tot2 + Convert.ToDecimal(Sales_TableDataGridView.Rows(i2).Cells.Item(6).Value)
                 ' Taxable amount is line total less offer amount less the row's discount share: 50
                 ' - 5 - 10 = 35, giving 5.25 VAT at 15 percent.
-                Dim mm As Decimal = (tots2 - vp2) - dis_first_Row
+                Dim Taxable_Amount As Decimal = (tots2 - vp2) - dis_first_Row
 
                 ' When VAT is off, cell 7 keeps whatever value it already had.
                 If My.Settings.Vats = "Yes" Then
 
-                    Tax_Res = Vat_Percent2 * mm
+                    Tax_Res = Vat_Percent * Taxable_Amount
                     Tax_Amo = Tax_Res / 100
                     Sales_TableDataGridView.Rows(i2).Cells.Item(7).Value = Tax_Amo
-                    Vat_Percent = Vat_Percent + Convert.ToDecimal(Sales_TableDataGridView.Rows(i2).Cells.Item(7).Value)
+                    Vat_Total = Vat_Total + Convert.ToDecimal(Sales_TableDataGridView.Rows(i2).Cells.Item(7).Value)
 
                 End If
 
@@ -337,7 +337,7 @@ Partial Public Class Temp_Inv_Form
     Private Sub Sales_TableDataGridView_CellEndEdit(sender As Object, e As DataGridViewCellEventArgs) Handles Sales_TableDataGridView.CellEndEdit
         Dim Offer_Percent, Offer_Percent2, totals_Result, tots2, SecondQty, SecondSellPrice As Decimal
         Dim rows_Count, i2 As Integer
-        Dim Tot, Tot2, Vat_Percent, Tax_Amo, Tax_Res, totals_Result2, vp2, Vat_Percent2 As Decimal
+        Dim Tot, Tot2, Vat_Total, Tax_Amo, Tax_Res, totals_Result2, vp2, Vat_Percent As Decimal
         Try
             ' Clears any error left by CellValidating once the edit is accepted.
             Sales_TableDataGridView.Rows(e.RowIndex).ErrorText = String.Empty
@@ -357,10 +357,10 @@ Partial Public Class Temp_Inv_Form
             Offer_Percent = 0
             Totals_Result = 0
             Tot = 0
-            Vat_Percent = 0
+            Vat_Total = 0
             Tax_Res = 0
             Tot2 = 0
-            Vat_Percent2 = My.Settings.Vat_Amo
+            Vat_Percent = My.Settings.Vat_Amo
             totals_Result2 = 0
             vp2 = 0
             Tax_Amo = 0
@@ -378,16 +378,16 @@ Partial Public Class Temp_Inv_Form
                 ' Unlike DataBindingComplete, this also writes the offer amount into cell 5.
                 Sales_TableDataGridView.Rows(i2).Cells.Item(5).Value = vp2
                 Tot2 = Tot2 + Convert.ToDecimal(Sales_TableDataGridView.Rows(i2).Cells.Item(6).Value)
-                Dim mm As Decimal = (tots2 - vp2) - dis_first_Row
+                Dim Taxable_Amount As Decimal = (tots2 - vp2) - dis_first_Row
 
 
                 If My.Settings.Vats = "Yes" Then
 
                     If My.Settings.Vats = "Yes" Then
-                        Tax_Res = Vat_Percent2 * mm
+                        Tax_Res = Vat_Percent * Taxable_Amount
                         Tax_Amo = Tax_Res / 100
                         Sales_TableDataGridView.Rows(i2).Cells.Item(7).Value = Tax_Amo
-                        Vat_Percent = Vat_Percent + Convert.ToDecimal(Sales_TableDataGridView.Rows(i2).Cells.Item(7).Value)
+                        Vat_Total = Vat_Total + Convert.ToDecimal(Sales_TableDataGridView.Rows(i2).Cells.Item(7).Value)
 
                     End If
                 End If
@@ -502,11 +502,11 @@ Partial Public Class Temp_Inv_Form
         GroupBox3.Size = New System.Drawing.Point(207, 164)
     End Sub
 
-    Private Sub Sales_Form_MouseClick(sender As Object, e As MouseEventArgs) Handles Me.MouseClick
+    Private Sub Temp_Inv_Form_MouseClick(sender As Object, e As MouseEventArgs) Handles Me.MouseClick
         GroupBox3.Size = New System.Drawing.Point(207, 57)
     End Sub
 
-    Private Sub Sales_Form_MouseHover(sender As Object, e As EventArgs) Handles Me.MouseHover
+    Private Sub Temp_Inv_Form_MouseHover(sender As Object, e As EventArgs) Handles Me.MouseHover
         GroupBox3.Size = New System.Drawing.Point(207, 57)
     End Sub
 
