@@ -59,7 +59,7 @@ Public Class Form1
         Try
             Dim Qty_ As Decimal = 0
             Dim Sell_Price_ As Decimal = 0
-            Dim T_Amount_ As Decimal = 0
+            Dim T_Ist_Disc_ As Decimal = 0
             Dim T_Vat_ As Decimal = 0
             Dim T_Dis_ As Decimal = 0
             Dim Amount_ As Decimal = 0
@@ -72,7 +72,7 @@ Public Class Form1
                 Sell_Price_ = Convert.ToDecimal(DataGridView1.Rows(i).Cells(2).Value)
                 T_Dis_ = T_Dis_ + Convert.ToDecimal(DataGridView1.Rows(i).Cells(4).Value)
                 T_Vat_ = T_Vat_ + Convert.ToDecimal(DataGridView1.Rows(i).Cells(5).Value)
-                T_Amount_ = T_Amount_ + Convert.ToDecimal(DataGridView1.Rows(i).Cells(6).Value)
+                T_Ist_Disc_ = T_Ist_Disc_ + Convert.ToDecimal(DataGridView1.Rows(i).Cells(6).Value)
                 Amount_ = Sell_Price_ * Qty_
                 ' Amount has no data property, so it is filled here each time binding completes.
                 DataGridView1.Rows(i).Cells(3).Value = Amount_
@@ -80,11 +80,11 @@ Public Class Form1
             Next
 
             Txt_Total.Text = "Total: " & Format(T_Amount, "N")
-            Txt_Discount.Text = "Discount: " & Format(T_Dis_ + T_Amount_, "N")
+            Txt_Discount.Text = "Discount: " & Format(T_Dis_ + T_Ist_Disc_, "N")
             Txt_Vat.Text = "Vat: " & Format(T_Vat_, "N")
             ' Example: one line of 2 x 50 = 100 with discounts 5 and 3 and VAT 8 shows Discount
             ' 8.00 and Sub total 100.00.
-            Txt_Sub_Total.Text = "Sub total: " & Format((T_Amount - T_Dis_ - T_Amount_) + T_Vat_, "N")
+            Txt_Sub_Total.Text = "Sub total: " & Format((T_Amount - T_Dis_ - T_Ist_Disc_) + T_Vat_, "N")
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         End Try

@@ -37,44 +37,44 @@ Public Class Invoice_Form
                 Txt_Sum.Text = "" : Txt_Vat.Text = "" : Txt_Discount.Text = "" : Txt_InsDisco.Text = "" : Txt_Total.Text = ""
                 Exit Sub
             End If
-            Dim discount, after_discount, vat, [each], totals, st_discont, sum_quantity, quanty, profites, priceUnit, DiscounOffer As Decimal
-            profites = 0
+            Dim discount, after_discount, vat, sum_totals, sum_offer, line_offer, sum_discount, unit_price, line_total, quantity, line_vat As Decimal
+            line_total = 0
             discount = 0
             after_discount = 0
             vat = 0
-            priceUnit = 0
-            quanty = 0
-            st_discont = 0
-            totals = 0
-            [each] = 0
-            DiscounOffer = 0
-            sum_quantity = 0
+            quantity = 0
+            unit_price = 0
+            line_offer = 0
+            sum_offer = 0
+            sum_totals = 0
+            line_vat = 0
+            sum_discount = 0
             For i = 0 To Sales_TableDataGridView.Rows.Count - 1
                 ' Cells are read by Index, which follows the designer's column order; dragging
                 ' columns only changes DisplayIndex. Here 3 is Sell_Price, 4 Sell_Qty, 5
                 ' Sell_Totals, 6 the offer, 7 the discount, 8 VAT and 9 the unbound Raw Total.
-                quanty = Convert.ToDecimal(Sales_TableDataGridView.Rows.Item(i).Cells(3).Value)
-                priceUnit = Convert.ToDecimal(Sales_TableDataGridView.Rows.Item(i).Cells(4).Value)
+                unit_price = Convert.ToDecimal(Sales_TableDataGridView.Rows.Item(i).Cells(3).Value)
+                quantity = Convert.ToDecimal(Sales_TableDataGridView.Rows.Item(i).Cells(4).Value)
                 discount = Convert.ToDecimal(Sales_TableDataGridView.Rows.Item(i).Cells(7).Value)
                 vat = vat + Convert.ToDecimal(Sales_TableDataGridView.Rows.Item(i).Cells(8).Value)
-                totals = totals + Convert.ToDecimal(Sales_TableDataGridView.Rows.Item(i).Cells(6).Value)
-                st_discont = Convert.ToDecimal(Sales_TableDataGridView.Rows.Item(i).Cells(6).Value)
-                DiscounOffer = Convert.ToDecimal(Sales_TableDataGridView.Rows.Item(i).Cells(8).Value)
-                sum_quantity += Sales_TableDataGridView.Rows.Item(i).Cells(7).Value
-                profites = priceUnit * quanty
+                sum_offer = sum_offer + Convert.ToDecimal(Sales_TableDataGridView.Rows.Item(i).Cells(6).Value)
+                line_offer = Convert.ToDecimal(Sales_TableDataGridView.Rows.Item(i).Cells(6).Value)
+                line_vat = Convert.ToDecimal(Sales_TableDataGridView.Rows.Item(i).Cells(8).Value)
+                sum_discount += Sales_TableDataGridView.Rows.Item(i).Cells(7).Value
+                line_total = quantity * unit_price
                 ' Price 10, qty 3, VAT 1.5, offer 2 and discount 1 give 30 + 1.5 - 2 - 1 = 28.5.
-                after_discount = (profites + DiscounOffer) - st_discont - discount
+                after_discount = (line_total + line_vat) - line_offer - discount
                 ' Column 9 has no DataPropertyName, so this value lives only in the grid cell and
                 ' never reaches Sales_Table.
                 Sales_TableDataGridView.Rows(i).Cells(9).Value = after_discount
-                [each] = [each] + Sales_TableDataGridView.Rows.Item(i).Cells(5).Value
+                sum_totals = sum_totals + Sales_TableDataGridView.Rows.Item(i).Cells(5).Value
             Next
-            Txt_Sum.Text = Format([each], "n")
+            Txt_Sum.Text = Format(sum_totals, "n")
             Txt_Vat.Text = Format(vat, "n")
-            Txt_Discount.Text = Format(totals, "n")
-            Txt_InsDisco.Text = Format(sum_quantity, "n")
+            Txt_Discount.Text = Format(sum_offer, "n")
+            Txt_InsDisco.Text = Format(sum_discount, "n")
             ' Balance plus VAT minus discount minus offer, e.g. 100 + 15 - 5 - 10 = 100.
-            Txt_Total.Text = Format(([each] + vat) - sum_quantity - totals, "n")
+            Txt_Total.Text = Format((sum_totals + vat) - sum_discount - sum_offer, "n")
 
         Catch ex As Exception
             MessageBox.Show(ex.Message)

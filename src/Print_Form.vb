@@ -69,7 +69,7 @@ Public Class Print_Form
             Dim Price As Decimal = 0
             Dim Dis As Decimal = 0
             Dim Tax As Decimal = 0
-            Dim Ist_Dic As Decimal = 0
+            Dim Ist_Disc As Decimal = 0
             Dim Amount As Decimal = 0
             Dim Total As Decimal = 0
             Dim TB_No As String = ""
@@ -85,7 +85,7 @@ Public Class Print_Form
                 Price = Convert.ToDecimal(Me.DataGridView1.Rows(i).Cells(2).Value)
                 Dis = Dis + Convert.ToDecimal(Me.DataGridView1.Rows(i).Cells(4).Value)
                 Tax = Tax + Convert.ToDecimal(Me.DataGridView1.Rows(i).Cells(5).Value)
-                Ist_Dic = Ist_Dic + Convert.ToDecimal(Me.DataGridView1.Rows(i).Cells(6).Value)
+                Ist_Disc = Ist_Disc + Convert.ToDecimal(Me.DataGridView1.Rows(i).Cells(6).Value)
                 Amount = Price * Qty
                 ' Amount is an unbound column, filled only here.
                 Me.DataGridView1.Rows(i).Cells(3).Value = Amount
@@ -99,10 +99,10 @@ Public Class Print_Form
             Next
 
             Me.Txt_Total.Text = "Total: " & Format(Total, "N")
-            Me.Txt_Discount.Text = "Discount: " & Format(Dis + Ist_Dic, "N")
+            Me.Txt_Discount.Text = "Discount: " & Format(Dis + Ist_Disc, "N")
             Me.Txt_Vat.Text = "Vat: " & Format(Tax, "N")
-            ' Example: Total 500, Dis 20, Ist_Dic 10, Tax 30 gives 500.
-            Me.Txt_Sub_Total.Text = "Sub To: " & Format(Total - Dis - Ist_Dic + Tax, "N")
+            ' Example: Total 500, Dis 20, Ist_Disc 10, Tax 30 gives 500.
+            Me.Txt_Sub_Total.Text = "Sub To: " & Format(Total - Dis - Ist_Disc + Tax, "N")
             Me.Lbl_Table_No.Text = "TB No:" & TB_No
             Me.Sell_Inv_IDLabel1.Text = "Bill No:" & InvID
             Me.Lbl_Cus_Name.Text = Cus_Name

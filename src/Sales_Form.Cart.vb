@@ -90,7 +90,7 @@ Partial Public Class Sales_Form
 
                 ' \\ Up\\ This code handel non binding .net Grid
 
-                Sales_TableDataGridView.DataSource = Nothing 'Replëcë nön-Büilt .net Gridview Contant to Binding System
+                Sales_TableDataGridView.DataSource = Nothing 'Replace non-Built .net Gridview Contant to Binding System
 
                 ' \\ Up\\ This code handel non binding .net Grid
 
